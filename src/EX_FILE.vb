@@ -49,7 +49,7 @@ Module EX_FILE
     Public KisyuInfo As KISYU_INFO_DEF
     Public UrlInfo As URL_INFO_DEF
 
-    Public Declare Function FindWindow Lib "user32" Alias "FindWindowA" (ByVal lpClassName As String, ByVal lpWindowName As String) As Integer
+    Public Declare Function FindWindow Lib "user32" Alias "FindWindowA" (<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpClassName As String, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpWindowName As String) As Integer
     Public Declare Function PostMessage Lib "user32" Alias "PostMessageA" (ByVal hWnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
     Public Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hWnd As Integer, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
 
@@ -76,7 +76,7 @@ Module EX_FILE
     Public Sub Registry_Read()
         ' "1" is used when the registry value is absent. SerialNo_Check rejects it with 2 because
         ' the second character is missing.
-        SerialNo = GetSetting("NIPPO", "eXcite100", "Serial", "1")
+        SerialNo = GetSetting("PELBEZO", "eXcite100", "Serial", "1")
     End Sub
 
     Public Function Passwd_Read() As Integer

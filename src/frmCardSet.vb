@@ -84,7 +84,7 @@ LoadError:
         PrinterName = MyDoc.PrinterSettings.PrinterName
         ' WScript.Network is created late-bound through its ProgID; SetDefaultPrinter changes the
         ' Windows default printer, so it must be put back on every exit path below.
-        WSHType = Type.GetTypeFromProgID("WScript.Network")
+        WSHType = CreateObject("WScript.Network").GetType()
         WSHNetwork = Activator.CreateInstance(WSHType)
 		
 		' A pending cell edit is checked first; if the check fails, the whole action is abandoned.

@@ -1,6 +1,33 @@
 Partial Class frmDataList
 	Inherits System.Windows.Forms.Form
 #Region "Windows フォーム デザイナーで必要です。"
+	<System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
+		MyBase.New()
+		InitializeComponent()
+	End Sub
+	<System.Diagnostics.DebuggerNonUserCode()> Protected Overloads Overrides Sub Dispose(ByVal Disposing As Boolean)
+		If Disposing Then
+			If Not components Is Nothing Then
+				components.Dispose()
+			End If
+		End If
+		MyBase.Dispose(Disposing)
+	End Sub
+	Private components As System.ComponentModel.IContainer
+	Public ToolTip1 As System.Windows.Forms.ToolTip
+	Public WithEvents cmdClose As System.Windows.Forms.Button
+	Public WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+	Public WithEvents Line3, Line2, _Line1_0, _Line1_4, _Line1_6, _Line1_7 As Microsoft.VisualBasic.PowerPacks.LineShape
+	Public WithEvents _Shape1_1, Shape3 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+	Public WithEvents _Label1_0, _Label1_1, _Label1_2, _Label1_3, _Label1_4, _Label1_5, _Label1_6, _Label1_7, _Label1_8, _Label1_9, _Label1_10, _Label1_11, _Label1_12, _Label1_13 As System.Windows.Forms.Label
+	Public WithEvents _Label2_0, _Label2_1, _Label2_2, _Label2_3, _Label2_5, _Label2_8, _Label2_10 As System.Windows.Forms.Label
+	Public WithEvents _Label4_0, _Label4_1, _Label4_2, _Label4_3, _Label4_4, _Label4_5, _Label4_6, _Label4_7, _Label4_8, _Label4_9, _Label4_10, _Label4_11, _Label4_12, _Label4_13 As System.Windows.Forms.Label
+	Public WithEvents _Label5_0, _Label5_1, _Label5_2, _Label5_3, _Label5_4, _Label5_5, _Label5_6, _Label5_7, _Label5_8, _Label5_9, _Label5_10, _Label5_11, _Label5_12, _Label5_13 As System.Windows.Forms.Label
+	Public WithEvents _Label6_0, _Label6_1, _Label6_2, _Label6_3, _Label6_4, _Label6_5, _Label6_6, _Label6_7, _Label6_8, _Label6_9, _Label6_10, _Label6_11, _Label6_12, _Label6_13 As System.Windows.Forms.Label
+	Public WithEvents _Label7_0, _Label7_1, _Label7_2, _Label7_3, _Label7_4, _Label7_5, _Label7_6, _Label7_7, _Label7_8, _Label7_9, _Label7_10, _Label7_11, _Label7_12, _Label7_13 As System.Windows.Forms.Label
+	Public WithEvents _Label8_0, _Label8_1, _Label8_2, _Label8_3, _Label8_4, _Label8_5, _Label8_6, _Label8_7, _Label8_8, _Label8_9, _Label8_10, _Label8_11, _Label8_12, _Label8_13 As System.Windows.Forms.Label
+	Public WithEvents Line1 As excite100.LineShapeArray
+	Public WithEvents Shape1 As excite100.RectangleShapeArray
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
 		Me.components = New System.ComponentModel.Container()
 		Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)

@@ -22,7 +22,7 @@ Partial Friend Class frmDataList
     Public WithEvents Label8 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
 	
 
-    Private Sub frmDataList_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub frmDataList_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
         Dim i As Short
         Dim intCount As Integer
@@ -132,18 +132,18 @@ L0:
 
     End Sub
 	
-    Private Sub frmDataList_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmDataList_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim Cancel As Boolean = eventArgs.Cancel
         Dim UnloadMode As System.Windows.Forms.CloseReason = eventArgs.CloseReason
 
         eventArgs.Cancel = Cancel
     End Sub
 
-    Private Sub cmdClose_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdClose_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdClose.Click
         Me.Close()
     End Sub
 	
-    Private Sub cmdBefore_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdBefore_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdBefore.Click
 
         iPageNo = iPageNo - 1
         Call page_disp()
@@ -154,7 +154,7 @@ L0:
 
     End Sub
 	
-    Private Sub CmdNext_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub CmdNext_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdNext.Click
 
         iPageNo = iPageNo + 1
         Call page_disp()

@@ -140,7 +140,7 @@ Friend Class frmDateSelect
         Else
             For i = 0 To sDay - 2
                 chkDay(i).Enabled = False
-                chkDay(i).Text = CStr(Day(DateAdd(DateInterval.Day, 0 - (sDay - i - 1), CHK_DATE)))
+                chkDay(i).Text = CStr(Microsoft.VisualBasic.Day(DateAdd(DateInterval.Day, 0 - (sDay - i - 1), CHK_DATE)))
                 chkDay(i).Font = Microsoft.VisualBasic.Compatibility.VB6.FontChangeBold(chkDay(i).Font, False)
                 chkDay(i).Text = ""
             Next i

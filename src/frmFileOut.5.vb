@@ -252,16 +252,16 @@ Partial Friend Class frmFileOut
 					If CStr(打刻(intIndex).入1打刻データ) <> "  :  " Then
 						' The punch text is split into its first 2 characters (hours) and last 2
 						' characters (minutes) to fill the two columns.
-						Print(F_No, TAB, Left(CStr(打刻(intIndex).入1打刻データ), 2)) '時間
-						Print(F_No, TAB, Right(CStr(打刻(intIndex).入1打刻データ), 2)) '分
+						Print(F_No, TAB, Microsoft.VisualBasic.Left(CStr(打刻(intIndex).入1打刻データ), 2)) '時間
+						Print(F_No, TAB, Microsoft.VisualBasic.Right(CStr(打刻(intIndex).入1打刻データ), 2)) '分
 					Else
 						' Two TABs leave both the hour and minute cells empty, keeping later
 						' columns in place.
 						Print(F_No, TAB, TAB)
 					End If
 					If CStr(打刻(intIndex).退1打刻データ) <> "  :  " Then
-						Print(F_No, TAB, Left(CStr(打刻(intIndex).退1打刻データ), 2)) '時間
-						Print(F_No, TAB, Right(CStr(打刻(intIndex).退1打刻データ), 2)) '分
+						Print(F_No, TAB, Microsoft.VisualBasic.Left(CStr(打刻(intIndex).退1打刻データ), 2)) '時間
+						Print(F_No, TAB, Microsoft.VisualBasic.Right(CStr(打刻(intIndex).退1打刻データ), 2)) '分
 					Else
 						Print(F_No, TAB, TAB)
 					End If
@@ -269,14 +269,14 @@ Partial Friend Class frmFileOut
 				If 出力ファイル.Item(1) Then
 					'データ書き込み
 					If CStr(打刻(intIndex).入2打刻データ) <> "  :  " Then
-						Print(F_No, TAB, Left(CStr(打刻(intIndex).入2打刻データ), 2)) '時間
-						Print(F_No, TAB, Right(CStr(打刻(intIndex).入2打刻データ), 2)) '分
+						Print(F_No, TAB, Microsoft.VisualBasic.Left(CStr(打刻(intIndex).入2打刻データ), 2)) '時間
+						Print(F_No, TAB, Microsoft.VisualBasic.Right(CStr(打刻(intIndex).入2打刻データ), 2)) '分
 					Else
 						Print(F_No, TAB, TAB)
 					End If
 					If CStr(打刻(intIndex).退2打刻データ) <> "  :  " Then
-						Print(F_No, TAB, Left(CStr(打刻(intIndex).退2打刻データ), 2)) '時間
-						Print(F_No, TAB, Right(CStr(打刻(intIndex).退2打刻データ), 2)) '分
+						Print(F_No, TAB, Microsoft.VisualBasic.Left(CStr(打刻(intIndex).退2打刻データ), 2)) '時間
+						Print(F_No, TAB, Microsoft.VisualBasic.Right(CStr(打刻(intIndex).退2打刻データ), 2)) '分
 					Else
 						Print(F_No, TAB, TAB)
 					End If
@@ -287,28 +287,28 @@ Partial Friend Class frmFileOut
 					' Unlike the clock layout, zero values are still printed here. The first 2 and
 					' last 2 characters of Func_Clock are taken as hours and minutes, which holds
 					' only for 2-digit hours.
-					Print(F_No, TAB, Left(Func_Clock(勤務データ(intIndex).就業時間), 2), TAB, Right(Func_Clock(勤務データ(intIndex).就業時間), 2))
+					Print(F_No, TAB, Microsoft.VisualBasic.Left(Func_Clock(勤務データ(intIndex).就業時間), 2), TAB, Microsoft.VisualBasic.Right(Func_Clock(勤務データ(intIndex).就業時間), 2))
 				End If
 				If 出力ファイル.Item(3) Then
-					Print(F_No, TAB, Left(Func_Clock(勤務データ(intIndex).遅早時間), 2), TAB, Right(Func_Clock(勤務データ(intIndex).遅早時間), 2))
+					Print(F_No, TAB, Microsoft.VisualBasic.Left(Func_Clock(勤務データ(intIndex).遅早時間), 2), TAB, Microsoft.VisualBasic.Right(Func_Clock(勤務データ(intIndex).遅早時間), 2))
 				End If
 				If 出力ファイル.Item(4) Then
-					Print(F_No, TAB, Left(Func_Clock(勤務データ(intIndex).残業時間), 2), TAB, Right(Func_Clock(勤務データ(intIndex).残業時間), 2))
+					Print(F_No, TAB, Microsoft.VisualBasic.Left(Func_Clock(勤務データ(intIndex).残業時間), 2), TAB, Microsoft.VisualBasic.Right(Func_Clock(勤務データ(intIndex).残業時間), 2))
 				End If
 				If 出力ファイル.Item(5) Then
-					Print(F_No, TAB, Left(Func_Clock(勤務データ(intIndex).早出時間), 2), TAB, Right(Func_Clock(勤務データ(intIndex).早出時間), 2))
+					Print(F_No, TAB, Microsoft.VisualBasic.Left(Func_Clock(勤務データ(intIndex).早出時間), 2), TAB, Microsoft.VisualBasic.Right(Func_Clock(勤務データ(intIndex).早出時間), 2))
 				End If
 				If 出力ファイル.Item(6) Then
-					Print(F_No, TAB, Left(Func_Clock(勤務データ(intIndex).深夜時間), 2), TAB, Right(Func_Clock(勤務データ(intIndex).深夜時間), 2))
+					Print(F_No, TAB, Microsoft.VisualBasic.Left(Func_Clock(勤務データ(intIndex).深夜時間), 2), TAB, Microsoft.VisualBasic.Right(Func_Clock(勤務データ(intIndex).深夜時間), 2))
 				End If
 				If 出力ファイル.Item(7) Then
-					Print(F_No, TAB, Left(Func_Clock(勤務データ(intIndex).休日時間), 2), TAB, Right(Func_Clock(勤務データ(intIndex).休日時間), 2))
+					Print(F_No, TAB, Microsoft.VisualBasic.Left(Func_Clock(勤務データ(intIndex).休日時間), 2), TAB, Microsoft.VisualBasic.Right(Func_Clock(勤務データ(intIndex).休日時間), 2))
 				End If
 				If 出力ファイル.Item(8) Then
-					Print(F_No, TAB, Left(Func_Clock(勤務データ(intIndex).法定外時間), 2), TAB, Right(Func_Clock(勤務データ(intIndex).法定外時間), 2))
+					Print(F_No, TAB, Microsoft.VisualBasic.Left(Func_Clock(勤務データ(intIndex).法定外時間), 2), TAB, Microsoft.VisualBasic.Right(Func_Clock(勤務データ(intIndex).法定外時間), 2))
 				End If
 				If 出力ファイル.Item(9) Then
-					Print(F_No, TAB, Left(Func_Clock(勤務データ(intIndex).勤務時間), 2), TAB, Right(Func_Clock(勤務データ(intIndex).勤務時間), 2))
+					Print(F_No, TAB, Microsoft.VisualBasic.Left(Func_Clock(勤務データ(intIndex).勤務時間), 2), TAB, Microsoft.VisualBasic.Right(Func_Clock(勤務データ(intIndex).勤務時間), 2))
 				End If
 				PrintLine(F_No)
 			End If
@@ -457,64 +457,64 @@ Partial Friend Class frmFileOut
 			Else
 				'データ有り
 				If Func_Clock計(就業_合計) <> "" Then
-					就業時 = Left(Func_Clock計(就業_合計), Len(Func_Clock計(就業_合計)) - 3)
-					就業分 = Right(Func_Clock計(就業_合計), 2)
+					就業時 = Microsoft.VisualBasic.Left(Func_Clock計(就業_合計), Len(Func_Clock計(就業_合計)) - 3)
+					就業分 = Microsoft.VisualBasic.Right(Func_Clock計(就業_合計), 2)
 				Else
 					就業時 = ""
 					就業分 = ""
 				End If
 				
 				If Func_Clock計(遅早_合計) <> "" Then
-					遅早時 = Left(Func_Clock計(遅早_合計), Len(Func_Clock計(遅早_合計)) - 3)
-					遅早分 = Right(Func_Clock計(遅早_合計), 2)
+					遅早時 = Microsoft.VisualBasic.Left(Func_Clock計(遅早_合計), Len(Func_Clock計(遅早_合計)) - 3)
+					遅早分 = Microsoft.VisualBasic.Right(Func_Clock計(遅早_合計), 2)
 				Else
 					遅早時 = ""
 					遅早分 = ""
 				End If
 				
 				If Func_Clock計(残業_合計) <> "" Then
-					残業時 = Left(Func_Clock計(残業_合計), Len(Func_Clock計(残業_合計)) - 3)
-					残業分 = Right(Func_Clock計(残業_合計), 2)
+					残業時 = Microsoft.VisualBasic.Left(Func_Clock計(残業_合計), Len(Func_Clock計(残業_合計)) - 3)
+					残業分 = Microsoft.VisualBasic.Right(Func_Clock計(残業_合計), 2)
 				Else
 					残業時 = ""
 					残業分 = ""
 				End If
 				
 				If Func_Clock計(早出_合計) <> "" Then
-					早出時 = Left(Func_Clock計(早出_合計), Len(Func_Clock計(早出_合計)) - 3)
-					早出分 = Right(Func_Clock計(早出_合計), 2)
+					早出時 = Microsoft.VisualBasic.Left(Func_Clock計(早出_合計), Len(Func_Clock計(早出_合計)) - 3)
+					早出分 = Microsoft.VisualBasic.Right(Func_Clock計(早出_合計), 2)
 				Else
 					早出時 = ""
 					早出分 = ""
 				End If
 				
 				If Func_Clock計(深夜_合計) <> "" Then
-					深夜残時 = Left(Func_Clock計(深夜_合計), Len(Func_Clock計(深夜_合計)) - 3)
-					深夜残分 = Right(Func_Clock計(深夜_合計), 2)
+					深夜残時 = Microsoft.VisualBasic.Left(Func_Clock計(深夜_合計), Len(Func_Clock計(深夜_合計)) - 3)
+					深夜残分 = Microsoft.VisualBasic.Right(Func_Clock計(深夜_合計), 2)
 				Else
 					深夜残時 = ""
 					深夜残分 = ""
 				End If
 				
 				If Func_Clock計(休日_合計) <> "" Then
-					休日時 = Left(Func_Clock計(休日_合計), Len(Func_Clock計(休日_合計)) - 3)
-					休日分 = Right(Func_Clock計(休日_合計), 2)
+					休日時 = Microsoft.VisualBasic.Left(Func_Clock計(休日_合計), Len(Func_Clock計(休日_合計)) - 3)
+					休日分 = Microsoft.VisualBasic.Right(Func_Clock計(休日_合計), 2)
 				Else
 					休日時 = ""
 					休日分 = ""
 				End If
 				
 				If Func_Clock計(法定外_合計) <> "" Then
-					法定外時 = Left(Func_Clock計(法定外_合計), Len(Func_Clock計(法定外_合計)) - 3)
-					法定外分 = Right(Func_Clock計(法定外_合計), 2)
+					法定外時 = Microsoft.VisualBasic.Left(Func_Clock計(法定外_合計), Len(Func_Clock計(法定外_合計)) - 3)
+					法定外分 = Microsoft.VisualBasic.Right(Func_Clock計(法定外_合計), 2)
 				Else
 					法定外時 = ""
 					法定外分 = ""
 				End If
 				
 				If Func_Clock計(勤務_合計) <> "" Then
-					合計時 = Left(Func_Clock計(勤務_合計), Len(Func_Clock計(勤務_合計)) - 3)
-					合計分 = Right(Func_Clock計(勤務_合計), 2)
+					合計時 = Microsoft.VisualBasic.Left(Func_Clock計(勤務_合計), Len(Func_Clock計(勤務_合計)) - 3)
+					合計分 = Microsoft.VisualBasic.Right(Func_Clock計(勤務_合計), 2)
 				Else
 					合計時 = ""
 					合計分 = ""

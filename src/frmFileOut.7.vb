@@ -163,56 +163,56 @@ Partial Friend Class frmFileOut
                 ' before the last three characters is hours, so "12:05" gives "12" and "05". An
                 ' empty result leaves both fields blank.
                 If Func_Clock計(就業_合計) <> "" Then
-                    就業時 = Left(Func_Clock計(就業_合計), Len(Func_Clock計(就業_合計)) - 3)
-                    就業分 = Right(Func_Clock計(就業_合計), 2)
+                    就業時 = Microsoft.VisualBasic.Left(Func_Clock計(就業_合計), Len(Func_Clock計(就業_合計)) - 3)
+                    就業分 = Microsoft.VisualBasic.Right(Func_Clock計(就業_合計), 2)
                 Else
                     就業時 = ""
                     就業分 = ""
                 End If
 
                 If Func_Clock計(遅早_合計) <> "" Then
-                    遅早時 = Left(Func_Clock計(遅早_合計), Len(Func_Clock計(遅早_合計)) - 3)
-                    遅早分 = Right(Func_Clock計(遅早_合計), 2)
+                    遅早時 = Microsoft.VisualBasic.Left(Func_Clock計(遅早_合計), Len(Func_Clock計(遅早_合計)) - 3)
+                    遅早分 = Microsoft.VisualBasic.Right(Func_Clock計(遅早_合計), 2)
                 Else
                     遅早時 = ""
                     遅早分 = ""
                 End If
 
                 If Func_Clock計(残業_合計) <> "" Then
-                    残業時 = Left(Func_Clock計(残業_合計), Len(Func_Clock計(残業_合計)) - 3)
-                    残業分 = Right(Func_Clock計(残業_合計), 2)
+                    残業時 = Microsoft.VisualBasic.Left(Func_Clock計(残業_合計), Len(Func_Clock計(残業_合計)) - 3)
+                    残業分 = Microsoft.VisualBasic.Right(Func_Clock計(残業_合計), 2)
                 Else
                     残業時 = ""
                     残業分 = ""
                 End If
 
                 If Func_Clock計(早出_合計) <> "" Then
-                    早出時 = Left(Func_Clock計(早出_合計), Len(Func_Clock計(早出_合計)) - 3)
-                    早出分 = Right(Func_Clock計(早出_合計), 2)
+                    早出時 = Microsoft.VisualBasic.Left(Func_Clock計(早出_合計), Len(Func_Clock計(早出_合計)) - 3)
+                    早出分 = Microsoft.VisualBasic.Right(Func_Clock計(早出_合計), 2)
                 Else
                     早出時 = ""
                     早出分 = ""
                 End If
 
                 If Func_Clock計(深夜_合計) <> "" Then
-                    深夜残時 = Left(Func_Clock計(深夜_合計), Len(Func_Clock計(深夜_合計)) - 3)
-                    深夜残分 = Right(Func_Clock計(深夜_合計), 2)
+                    深夜残時 = Microsoft.VisualBasic.Left(Func_Clock計(深夜_合計), Len(Func_Clock計(深夜_合計)) - 3)
+                    深夜残分 = Microsoft.VisualBasic.Right(Func_Clock計(深夜_合計), 2)
                 Else
                     深夜残時 = ""
                     深夜残分 = ""
                 End If
 
                 If Func_Clock計(休日_合計) <> "" Then
-                    休日時 = Left(Func_Clock計(休日_合計), Len(Func_Clock計(休日_合計)) - 3)
-                    休日分 = Right(Func_Clock計(休日_合計), 2)
+                    休日時 = Microsoft.VisualBasic.Left(Func_Clock計(休日_合計), Len(Func_Clock計(休日_合計)) - 3)
+                    休日分 = Microsoft.VisualBasic.Right(Func_Clock計(休日_合計), 2)
                 Else
                     休日時 = ""
                     休日分 = ""
                 End If
 
                 If Func_Clock計(法定外_合計) <> "" Then
-                    法定外時 = Left(Func_Clock計(法定外_合計), Len(Func_Clock計(法定外_合計)) - 3)
-                    法定外分 = Right(Func_Clock計(法定外_合計), 2)
+                    法定外時 = Microsoft.VisualBasic.Left(Func_Clock計(法定外_合計), Len(Func_Clock計(法定外_合計)) - 3)
+                    法定外分 = Microsoft.VisualBasic.Right(Func_Clock計(法定外_合計), 2)
                 Else
                     法定外時 = ""
                     法定外分 = ""

@@ -40,7 +40,7 @@ Friend Class frmInitConfirm
         Call SaveSetting("PELBEZO", "eXcite100", "Reg_Day", Common.Set_YYYY & Common.Set_MM & Common.Set_DD)
         Call SaveSetting("PELBEZO", "eXcite100", "Pass_Wd", EX_FILE.Passwd(0))
 
-        Call frmInitPassWord.Show()
+        Call frmInitUserEntry.Show()
         UnLoad_Flg = True
         Me.Close()
     End Sub

@@ -115,7 +115,7 @@ Friend Class frmKubunSet
 		
 		標準印刷機名 = 印刷ドキュメント.PrinterSettings.PrinterName
 		
-		Dim Shell As Type = Type.GetTypeFromProgID("WScript.Network")
+		Dim Shell As Type = CreateObject("WScript.Network").GetType()
 		Dim shellInstance As Object = Activator.CreateInstance(Shell)
 		
 		

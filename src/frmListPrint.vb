@@ -259,7 +259,7 @@ LOAD_ERR:
         Dim newPrint As New System.Drawing.Printing.PrintDocument
         Dim strNormalPrinter As String = newPrint.PrinterSettings.PrinterName
 
-        Dim wsh As Type = Type.GetTypeFromProgID("WScript.Network")
+        Dim wsh As Type = CreateObject("WScript.Network").GetType()
         Dim net As Object = Activator.CreateInstance(wsh)
 
         ' Checked before the printer count, so an empty employee table is reported first.

@@ -124,7 +124,7 @@ L0:
 		Dim i, ret As Short
         ' Created before any check, so both the normal path and L0 can restore the default
         ' printer.
-        NetworkType = System.Type.GetTypeFromProgID("WScript.Network")
+        NetworkType = CreateObject("WScript.Network").GetType()
         objNetwork = System.Activator.CreateInstance(NetworkType)
 
 

@@ -205,68 +205,68 @@ Friend Class frmTimeLogInf
 			' The user scale is 9000 twips over 600 pixels, which is 15 twips per pixel. Row
 			' j's top is row 0's top plus 270·j twips. For example, row 0 at 3 px is 45 twips,
 			' so row 2 sits at 585 twips, which is 39 px.
-			Y_pos = VB6.FromPixelsUserY(CDouble(lbl社員番号(0).Top), 0, 9000, 600) + 270 * j
+			Y_pos = VB6.FromPixelsUserY(CDbl(lbl社員番号(0).Top), 0, 9000, 600) + 270 * j
 
 			'################
 			' Row 0 左に出る灰色の四角
 			lbl社員番号.Load(j)
 			' Converting X to user units and back with the same 9945/663 scale leaves Left at
 			' row 0's column. Only Y changes per row.
-			lbl社員番号(j).SetBounds(VB6.ToPixelsUserX(VB6.FromPixelsUserX(CDouble(lbl社員番号(0).Left), 0, 9945, 663), 0, 9945, 663), VB6.ToPixelsUserY(Y_pos, 0, 9000, 600), 0, 0, Windows.Forms.BoundsSpecified.X Or Windows.Forms.BoundsSpecified.Y)
+			lbl社員番号(j).SetBounds(VB6.ToPixelsUserX(VB6.FromPixelsUserX(CDbl(lbl社員番号(0).Left), 0, 9945, 663), 0, 9945, 663), VB6.ToPixelsUserY(Y_pos, 0, 9000, 600), 0, 0, Windows.Forms.BoundsSpecified.X Or Windows.Forms.BoundsSpecified.Y)
 			lbl社員番号(j).Visible = True
 
 			'-------------------------------------
 			lbl氏名.Load(j)
-			lbl氏名(j).SetBounds(VB6.ToPixelsUserX(VB6.FromPixelsUserX(CDouble(lbl氏名(0).Left), 0, 9945, 663), 0, 9945, 663), VB6.ToPixelsUserY(Y_pos, 0, 9000, 600), 0, 0, Windows.Forms.BoundsSpecified.X Or Windows.Forms.BoundsSpecified.Y)
+			lbl氏名(j).SetBounds(VB6.ToPixelsUserX(VB6.FromPixelsUserX(CDbl(lbl氏名(0).Left), 0, 9945, 663), 0, 9945, 663), VB6.ToPixelsUserY(Y_pos, 0, 9000, 600), 0, 0, Windows.Forms.BoundsSpecified.X Or Windows.Forms.BoundsSpecified.Y)
 			lbl氏名(j).Visible = True
 			'################
 			' Row 打刻１	１日稼動開始　第１打刻
 			lbl打刻1.Load(j)
-			lbl打刻1(j).SetBounds(VB6.ToPixelsUserX(VB6.FromPixelsUserX(CDouble(lbl打刻1(0).Left), 0, 9945, 663), 0, 9945, 663), VB6.ToPixelsUserY(Y_pos, 0, 9000, 600), 0, 0, Windows.Forms.BoundsSpecified.X Or Windows.Forms.BoundsSpecified.Y)
+			lbl打刻1(j).SetBounds(VB6.ToPixelsUserX(VB6.FromPixelsUserX(CDbl(lbl打刻1(0).Left), 0, 9945, 663), 0, 9945, 663), VB6.ToPixelsUserY(Y_pos, 0, 9000, 600), 0, 0, Windows.Forms.BoundsSpecified.X Or Windows.Forms.BoundsSpecified.Y)
 			lbl打刻1(j).Visible = True
 
 			lbl打刻2.Load(j)
-			lbl打刻2(j).SetBounds(VB6.ToPixelsUserX(VB6.FromPixelsUserX(CDouble(lbl打刻2(0).Left), 0, 9945, 663), 0, 9945, 663), VB6.ToPixelsUserY(Y_pos, 0, 9000, 600), 0, 0, Windows.Forms.BoundsSpecified.X Or Windows.Forms.BoundsSpecified.Y)
+			lbl打刻2(j).SetBounds(VB6.ToPixelsUserX(VB6.FromPixelsUserX(CDbl(lbl打刻2(0).Left), 0, 9945, 663), 0, 9945, 663), VB6.ToPixelsUserY(Y_pos, 0, 9000, 600), 0, 0, Windows.Forms.BoundsSpecified.X Or Windows.Forms.BoundsSpecified.Y)
 			lbl打刻2(j).Visible = True
 
 			lbl打刻3.Load(j)
-			lbl打刻3(j).SetBounds(VB6.ToPixelsUserX(VB6.FromPixelsUserX(CDouble(lbl打刻3(0).Left), 0, 9945, 663), 0, 9945, 663), VB6.ToPixelsUserY(Y_pos, 0, 9000, 600), 0, 0, Windows.Forms.BoundsSpecified.X Or Windows.Forms.BoundsSpecified.Y)
+			lbl打刻3(j).SetBounds(VB6.ToPixelsUserX(VB6.FromPixelsUserX(CDbl(lbl打刻3(0).Left), 0, 9945, 663), 0, 9945, 663), VB6.ToPixelsUserY(Y_pos, 0, 9000, 600), 0, 0, Windows.Forms.BoundsSpecified.X Or Windows.Forms.BoundsSpecified.Y)
 			lbl打刻3(j).Visible = True
 
 			lbl打刻4.Load(j)
-			lbl打刻4(j).SetBounds(VB6.ToPixelsUserX(VB6.FromPixelsUserX(CDouble(lbl打刻4(0).Left), 0, 9945, 663), 0, 9945, 663), VB6.ToPixelsUserY(Y_pos, 0, 9000, 600), 0, 0, Windows.Forms.BoundsSpecified.X Or Windows.Forms.BoundsSpecified.Y)
+			lbl打刻4(j).SetBounds(VB6.ToPixelsUserX(VB6.FromPixelsUserX(CDbl(lbl打刻4(0).Left), 0, 9945, 663), 0, 9945, 663), VB6.ToPixelsUserY(Y_pos, 0, 9000, 600), 0, 0, Windows.Forms.BoundsSpecified.X Or Windows.Forms.BoundsSpecified.Y)
 			lbl打刻4(j).Visible = True
 
 			lbl打刻5.Load(j)
-			lbl打刻5(j).SetBounds(VB6.ToPixelsUserX(VB6.FromPixelsUserX(CDouble(lbl打刻5(0).Left), 0, 9945, 663), 0, 9945, 663), VB6.ToPixelsUserY(Y_pos, 0, 9000, 600), 0, 0, Windows.Forms.BoundsSpecified.X Or Windows.Forms.BoundsSpecified.Y)
+			lbl打刻5(j).SetBounds(VB6.ToPixelsUserX(VB6.FromPixelsUserX(CDbl(lbl打刻5(0).Left), 0, 9945, 663), 0, 9945, 663), VB6.ToPixelsUserY(Y_pos, 0, 9000, 600), 0, 0, Windows.Forms.BoundsSpecified.X Or Windows.Forms.BoundsSpecified.Y)
 			lbl打刻5(j).Visible = True
 
 			lbl打刻6.Load(j)
-			lbl打刻6(j).SetBounds(VB6.ToPixelsUserX(VB6.FromPixelsUserX(CDouble(lbl打刻6(0).Left), 0, 9945, 663), 0, 9945, 663), VB6.ToPixelsUserY(Y_pos, 0, 9000, 600), 0, 0, Windows.Forms.BoundsSpecified.X Or Windows.Forms.BoundsSpecified.Y)
+			lbl打刻6(j).SetBounds(VB6.ToPixelsUserX(VB6.FromPixelsUserX(CDbl(lbl打刻6(0).Left), 0, 9945, 663), 0, 9945, 663), VB6.ToPixelsUserY(Y_pos, 0, 9000, 600), 0, 0, Windows.Forms.BoundsSpecified.X Or Windows.Forms.BoundsSpecified.Y)
 			lbl打刻6(j).Visible = True
 
 			lbl打刻7.Load(j)
-			lbl打刻7(j).SetBounds(VB6.ToPixelsUserX(VB6.FromPixelsUserX(CDouble(lbl打刻7(0).Left), 0, 9945, 663), 0, 9945, 663), VB6.ToPixelsUserY(Y_pos, 0, 9000, 600), 0, 0, Windows.Forms.BoundsSpecified.X Or Windows.Forms.BoundsSpecified.Y)
+			lbl打刻7(j).SetBounds(VB6.ToPixelsUserX(VB6.FromPixelsUserX(CDbl(lbl打刻7(0).Left), 0, 9945, 663), 0, 9945, 663), VB6.ToPixelsUserY(Y_pos, 0, 9000, 600), 0, 0, Windows.Forms.BoundsSpecified.X Or Windows.Forms.BoundsSpecified.Y)
 			lbl打刻7(j).Visible = True
 
 			lbl打刻8.Load(j)
-			lbl打刻8(j).SetBounds(VB6.ToPixelsUserX(VB6.FromPixelsUserX(CDouble(lbl打刻8(0).Left), 0, 9945, 663), 0, 9945, 663), VB6.ToPixelsUserY(Y_pos, 0, 9000, 600), 0, 0, Windows.Forms.BoundsSpecified.X Or Windows.Forms.BoundsSpecified.Y)
+			lbl打刻8(j).SetBounds(VB6.ToPixelsUserX(VB6.FromPixelsUserX(CDbl(lbl打刻8(0).Left), 0, 9945, 663), 0, 9945, 663), VB6.ToPixelsUserY(Y_pos, 0, 9000, 600), 0, 0, Windows.Forms.BoundsSpecified.X Or Windows.Forms.BoundsSpecified.Y)
 			lbl打刻8(j).Visible = True
 
 			lbl打刻9.Load(j)
-			lbl打刻9(j).SetBounds(VB6.ToPixelsUserX(VB6.FromPixelsUserX(CDouble(lbl打刻9(0).Left), 0, 9945, 663), 0, 9945, 663), VB6.ToPixelsUserY(Y_pos, 0, 9000, 600), 0, 0, Windows.Forms.BoundsSpecified.X Or Windows.Forms.BoundsSpecified.Y)
+			lbl打刻9(j).SetBounds(VB6.ToPixelsUserX(VB6.FromPixelsUserX(CDbl(lbl打刻9(0).Left), 0, 9945, 663), 0, 9945, 663), VB6.ToPixelsUserY(Y_pos, 0, 9000, 600), 0, 0, Windows.Forms.BoundsSpecified.X Or Windows.Forms.BoundsSpecified.Y)
 			lbl打刻9(j).Visible = True
 
 			lbl打刻10.Load(j)
-			lbl打刻10(j).SetBounds(VB6.ToPixelsUserX(VB6.FromPixelsUserX(CDouble(lbl打刻10(0).Left), 0, 9945, 663), 0, 9945, 663), VB6.ToPixelsUserY(Y_pos, 0, 9000, 600), 0, 0, Windows.Forms.BoundsSpecified.X Or Windows.Forms.BoundsSpecified.Y)
+			lbl打刻10(j).SetBounds(VB6.ToPixelsUserX(VB6.FromPixelsUserX(CDbl(lbl打刻10(0).Left), 0, 9945, 663), 0, 9945, 663), VB6.ToPixelsUserY(Y_pos, 0, 9000, 600), 0, 0, Windows.Forms.BoundsSpecified.X Or Windows.Forms.BoundsSpecified.Y)
 			lbl打刻10(j).Visible = True
 
 			lbl打刻11.Load(j)
-			lbl打刻11(j).SetBounds(VB6.ToPixelsUserX(VB6.FromPixelsUserX(CDouble(lbl打刻11(0).Left), 0, 9945, 663), 0, 9945, 663), VB6.ToPixelsUserY(Y_pos, 0, 9000, 600), 0, 0, Windows.Forms.BoundsSpecified.X Or Windows.Forms.BoundsSpecified.Y)
+			lbl打刻11(j).SetBounds(VB6.ToPixelsUserX(VB6.FromPixelsUserX(CDbl(lbl打刻11(0).Left), 0, 9945, 663), 0, 9945, 663), VB6.ToPixelsUserY(Y_pos, 0, 9000, 600), 0, 0, Windows.Forms.BoundsSpecified.X Or Windows.Forms.BoundsSpecified.Y)
 			lbl打刻11(j).Visible = True
 
 			lbl打刻12.Load(j)
-			lbl打刻12(j).SetBounds(VB6.ToPixelsUserX(VB6.FromPixelsUserX(CDouble(lbl打刻12(0).Left), 0, 9945, 663), 0, 9945, 663), VB6.ToPixelsUserY(Y_pos, 0, 9000, 600), 0, 0, Windows.Forms.BoundsSpecified.X Or Windows.Forms.BoundsSpecified.Y)
+			lbl打刻12(j).SetBounds(VB6.ToPixelsUserX(VB6.FromPixelsUserX(CDbl(lbl打刻12(0).Left), 0, 9945, 663), 0, 9945, 663), VB6.ToPixelsUserY(Y_pos, 0, 9000, 600), 0, 0, Windows.Forms.BoundsSpecified.X Or Windows.Forms.BoundsSpecified.Y)
 			lbl打刻12(j).Visible = True
 
 			'################ 横線
@@ -276,8 +276,8 @@ Friend Class frmTimeLogInf
 			LineH.Load(j + 1)
 			' LineH(j + 1) is the rule under row j. LineH(0) is the top edge and LineH(1) lies
 			' under row 0 at 270 twips.
-			LineH(j + 1).X1 = VB6.TwipsToPixelsX(VB6.PixelsToTwipsX(CDouble(LineH(0).X1)))
-			LineH(j + 1).X2 = VB6.TwipsToPixelsX(VB6.PixelsToTwipsX(CDouble(LineH(0).X2)))
+			LineH(j + 1).X1 = VB6.TwipsToPixelsX(VB6.PixelsToTwipsX(CDbl(LineH(0).X1)))
+			LineH(j + 1).X2 = VB6.TwipsToPixelsX(VB6.PixelsToTwipsX(CDbl(LineH(0).X2)))
 			LineH(j + 1).Y1 = VB6.TwipsToPixelsY((Y_pos + 270))
 			LineH(j + 1).Y2 = VB6.TwipsToPixelsY((Y_pos + 270))
 			LineH(j + 1).Visible = True
@@ -287,10 +287,10 @@ Friend Class frmTimeLogInf
 		' j carries on from the loop above. Filler rules go down to row i + 1 so the empty
 		' rows of a short list still show the grid.
 		For j = j To i + 1
-			Y_pos = VB6.FromPixelsUserY(CDouble(lbl打刻1(0).Top), 0, 9000, 600) + 270 * j + 270 - 40
+			Y_pos = VB6.FromPixelsUserY(CDbl(lbl打刻1(0).Top), 0, 9000, 600) + 270 * j + 270 - 40
 			LineH.Load(j + 1)
-			LineH(j + 1).X1 = VB6.TwipsToPixelsX(VB6.PixelsToTwipsX(CDouble(LineH(0).X1)))
-			LineH(j + 1).X2 = VB6.TwipsToPixelsX(VB6.PixelsToTwipsX(CDouble(LineH(0).X2)))
+			LineH(j + 1).X1 = VB6.TwipsToPixelsX(VB6.PixelsToTwipsX(CDbl(LineH(0).X1)))
+			LineH(j + 1).X2 = VB6.TwipsToPixelsX(VB6.PixelsToTwipsX(CDbl(LineH(0).X2)))
 			LineH(j + 1).Y1 = VB6.TwipsToPixelsY(Y_pos)
 			LineH(j + 1).Y2 = VB6.TwipsToPixelsY(Y_pos)
 			LineH(j + 1).Visible = True
@@ -336,7 +336,7 @@ Friend Class frmTimeLogInf
                    ' Str gives a leading space for positive numbers, and Right(…, 2) keeps two
                    ' characters. This pads single digits with a space: month 4 gives " 4", month
                    ' 12 gives "12".
-                   Me.cboDate.Items.Add(Microsoft.VisualBasic.Right(Str(Month(X2)), 2) & "月" & Microsoft.VisualBasic.Right(Str(Day(X2)), 2) & "日")
+                   Me.cboDate.Items.Add(Microsoft.VisualBasic.Right(Str(Month(X2)), 2) & "月" & Microsoft.VisualBasic.Right(Str(Microsoft.VisualBasic.Day(X2)), 2) & "日")
                    X2 = DateAdd(DateInterval.Day, 1, X2)
                Loop
                ' This raises SelectedIndexChanged, but DatePos is already 0, so the handler does
