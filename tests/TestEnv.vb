@@ -49,6 +49,34 @@ Public Class TestEnv
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Opens a month as the start screen does behind its serial check: what frmStartUp_Load reads after the
+    ''' check, then 開始 with the given year, month and password. Returns the start screen (never shown).
+    ''' </summary>
+    Public Shared Function OpenMonth(year As String, month As String, Optional password As String = "977210") As Form
+        ' The model as SerialNo_Check leaves it when a serial matches its table (type 2, the stock icon and image).
+        excite100.EX_FILE.SerialNo_Check("12A3456789")
+        excite100.EX_FILE.KisyuInfo.機種タイプ = 2
+        excite100.EX_FILE.Passwd_Read()
+        excite100.EX_FILE.UrlInfo_Read()
+        excite100.DB_FILE.dbsmMst = excite100.UpgradeSupport.DAODBEngine_definst.OpenDatabase(excite100.My.MyProject.Application.Info.DirectoryPath & "\data\excite.mdb")
+        excite100.DB_FILE.起動_TBL_Read()
+        Dim start As New excite100.frmStartUp()
+        start.cboYear.Items.Add(year)
+        start.cboYear.Text = year
+        start.cboMonth.Text = month
+        start.txtPwd.Text = password
+        Using New MessageBoxes()
+            Click(start.cmdStart)
+        End Using
+        Return start
+    End Function
+
+    ''' <summary>Clicks a button of a form that is not shown, where PerformClick does nothing.</summary>
+    Public Shared Sub Click(button As Button)
+        GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(button, New Object() {EventArgs.Empty})
+    End Sub
+
     ''' <summary>Reads one value with the sqlite3 command, "" for none.</summary>
     Public Shared Function Query(db As String, sql As String) As String
         Dim p As New Process()
