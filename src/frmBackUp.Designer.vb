@@ -112,7 +112,7 @@
         Me._cbo月範囲_1.IntegralHeight = True
         Me._cbo月範囲_1.Cursor = System.Windows.Forms.Cursors.Default
         Me._cbo月範囲_1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._cbo月範囲_1.Sorted = False
+        Me._cbo月範囲_1.Sorted = True
         Me._cbo月範囲_1.TabStop = True
         Me._cbo月範囲_1.Visible = True
         Me._cbo月範囲_1.Name = "_cbo月範囲_1"
@@ -203,7 +203,7 @@
         Me._cbo月範囲_0.IntegralHeight = True
         Me._cbo月範囲_0.Cursor = System.Windows.Forms.Cursors.Default
         Me._cbo月範囲_0.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._cbo月範囲_0.Sorted = False
+        Me._cbo月範囲_0.Sorted = True
         Me._cbo月範囲_0.TabStop = True
         Me._cbo月範囲_0.Visible = True
         Me._cbo月範囲_0.Name = "_cbo月範囲_0"

@@ -49,8 +49,8 @@ Friend Class frmBackUp
 		cbo月範囲(1).Items.Add(mLeft4 & "年 " & mMid2 & "月")
 		
 		Dim sCnt As Short = 1
-		' Dir() with no argument continues the same search. The list follows the order in which
-		' Dir returns files, and sCnt counts the entries.
+		' Dir() with no argument continues the same search. The lists are sorted, so the months
+		' run in order whatever order Dir returns files in, and sCnt counts the entries.
 		Do While ret <> ""
 			ret = Dir()
 			If ret <> "" Then
@@ -250,8 +250,7 @@ L0:
 					End If
 				Loop 
 				
-				' new_sykpath now holds the last file copied, so that is the database reopened.
-				dbsmMon = DAODBEngine_definst.OpenDatabase(new_sykpath)
+				dbsmMon = DAODBEngine_definst.OpenDatabase(My.Application.Info.DirectoryPath & "\data\" & syori_NenTuki_moto & "excite.mdb")
 				
 				CopySyk = False
 				
@@ -312,8 +311,7 @@ L0:
 					FileCopy(new_sykpath, sFileName)
 				Next cnt
 				
-				' Reopens the end month of the range, the last path built in the loop.
-				dbsmMon = DAODBEngine_definst.OpenDatabase(new_sykpath)
+				dbsmMon = DAODBEngine_definst.OpenDatabase(My.Application.Info.DirectoryPath & "\data\" & syori_NenTuki_moto & "excite.mdb")
 				
 				CopySyk = False
 				
@@ -334,7 +332,7 @@ L0:
 		
 		' Reopens the monthly database if the error happened while it was closed for copying.
 		If CopySyk = True Then
-			dbsmMon = DAODBEngine_definst.OpenDatabase(new_sykpath)
+			dbsmMon = DAODBEngine_definst.OpenDatabase(My.Application.Info.DirectoryPath & "\data\" & syori_NenTuki_moto & "excite.mdb")
 		End If
 		
 		MsgBox("バックアップに失敗しました。" & vbCrLf & vbCrLf & "エラー：(" & Err.Number & ")" & Err.Description, MsgBoxStyle.Exclamation, "バックアップ")

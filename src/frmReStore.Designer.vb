@@ -122,7 +122,7 @@ Partial Class frmReStore
         Me._cbo月範囲_1.IntegralHeight = True
         Me._cbo月範囲_1.Cursor = System.Windows.Forms.Cursors.Default
         Me._cbo月範囲_1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._cbo月範囲_1.Sorted = False
+        Me._cbo月範囲_1.Sorted = True
         Me._cbo月範囲_1.TabStop = True
         Me._cbo月範囲_1.Visible = True
         Me._cbo月範囲_1.Name = "_cbo月範囲_1"
@@ -199,7 +199,7 @@ Partial Class frmReStore
         Me._cbo月範囲_0.IntegralHeight = True
         Me._cbo月範囲_0.Cursor = System.Windows.Forms.Cursors.Default
         Me._cbo月範囲_0.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._cbo月範囲_0.Sorted = False
+        Me._cbo月範囲_0.Sorted = True
         Me._cbo月範囲_0.TabStop = True
         Me._cbo月範囲_0.Visible = True
         Me._cbo月範囲_0.Name = "_cbo月範囲_0"

@@ -68,8 +68,7 @@ Friend Class frmReStore
                     Exit Sub
                 End If
 
-                ' myClose is set before Close so that the error handler reopens the database. If a
-                ' copy fails, it opens whatever myPath holds at that moment.
+                ' myClose is set before Close so that the error handler reopens the database.
                 myClose = True
                 '元のデータベースをクローズ
                 DB_FILE.dbsmMon.Close()
@@ -146,8 +145,7 @@ Friend Class frmReStore
 
                 Loop
 
-                ' This opens the last file copied, which is whichever name Dir returned last.
-                DB_FILE.dbsmMon = DAODBEngine_definst.OpenDatabase(myPath)
+                DB_FILE.dbsmMon = DAODBEngine_definst.OpenDatabase(My.Application.Info.DirectoryPath & "\data\" & Syori_NenTuki_moto & "excite.mdb")
                 myClose = False
 
                 '起動マスターの復元パス更新
@@ -206,8 +204,7 @@ Friend Class frmReStore
                     FileCopy(myMsg, myPath)
                 Next
 
-                ' This opens the target for End_Point, the last month in the range.
-                DB_FILE.dbsmMon = DAODBEngine_definst.OpenDatabase(myPath)
+                DB_FILE.dbsmMon = DAODBEngine_definst.OpenDatabase(My.Application.Info.DirectoryPath & "\data\" & Syori_NenTuki_moto & "excite.mdb")
                 myClose = False
 
                 '起動マスターの復元パス更新
@@ -220,16 +217,17 @@ Friend Class frmReStore
         End If
         ' This is reached after a restore, when the folder choice is empty, or when no option is
         ' checked. It is not reached after answering No, after a missing file or after an error.
-        frmDataInput.Close()
-        frmKojinEdit.Close()
-        frmListEdit.Close()
-        frmFileOut.Close()
-        frmListPrint.Close()
-        frmCardSet.Close()
-        frmSetMenu.Close()
-        frmMasSet.Close()
-        frmKubunSet.Close()
-        frmCalendar.Close()
+        ' Dispose, not Close: Mono refuses to close a form while this dialog is modal.
+        frmDataInput.Dispose()
+        frmKojinEdit.Dispose()
+        frmListEdit.Dispose()
+        frmFileOut.Dispose()
+        frmListPrint.Dispose()
+        frmCardSet.Dispose()
+        frmSetMenu.Dispose()
+        frmMasSet.Dispose()
+        frmKubunSet.Dispose()
+        frmCalendar.Dispose()
         Me.Close()
         frmSetMenu.Show()
         Exit Sub
@@ -238,7 +236,7 @@ MYERR:
         ' The database is reopened only if it was closed. If no error occurred before the close,
         ' dbsmMon is left as it was.
         If myClose = True Then
-            DB_FILE.dbsmMon = DAODBEngine_definst.OpenDatabase(myPath)
+            DB_FILE.dbsmMon = DAODBEngine_definst.OpenDatabase(My.Application.Info.DirectoryPath & "\data\" & Syori_NenTuki_moto & "excite.mdb")
         End If
         MsgBox("ファイル呼び出しに失敗しました。" & vbCrLf & vbCrLf & _
                    "エラー：(" & Err.Number & ")" & Err.Description, MsgBoxStyle.Exclamation, "リストア")
