@@ -56,6 +56,10 @@ Friend Class frmMasSet
 	
 	Private Sub frmMasSet_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		
+		' Mono makes the binding context when a combo cell first asks for it and rebinds the grid
+		' then, which moves the current cell to the first cell; one made here keeps the grid as is.
+		Me.BindingContext = New System.Windows.Forms.BindingContext()
+		
 		' Rows must exist before Item(x, 0) is read for the sizes below. This call comes before On
 		' Error, so a failure here is not handled by L0.
 		Call SetGridMasSetAll()
@@ -387,6 +391,12 @@ L0:
             GridMasSet.Item(社員番号_GridCol, i).Value = 個人_Edit(i).社員番号
             GridMasSet.Item(氏名_GridCol, i).Value = 個人_Edit(i).氏名
 
+            ' Mono gives a column's DataSource only to cells made afterwards and lists nothing from
+            ' it without a ValueMember, so each row's combo cells get the choices as items here.
+            CType(GridMasSet.Item(機器_GridCol, i), DataGridViewComboBoxCell).Items.Clear()
+            CType(GridMasSet.Item(機器_GridCol, i), DataGridViewComboBoxCell).Items.AddRange(department.ToArray())
+            CType(GridMasSet.Item(区分_GridCol, i), DataGridViewComboBoxCell).Items.Clear()
+            CType(GridMasSet.Item(区分_GridCol, i), DataGridViewComboBoxCell).Items.AddRange(sect.ToArray())
             GridMasSet.Item(機器_GridCol, i).Value = 個人_Edit(i).機器
             GridMasSet.Item(カード番号_GridCol, i).Value = 個人_Edit(i).カード番号
             GridMasSet.Item(区分_GridCol, i).Value = 個人_Edit(i).区分
@@ -997,18 +1007,23 @@ L0:
 
     End Sub
 
-    Private Sub GridMasSet_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridMasSet.CurrentCellDirtyStateChanged
+    ' Mono's grid never raises CurrentCellDirtyStateChanged nor sets IsCurrentCellDirty: a click on a
+    ' check box there only changes the edited value and raises CellContentClick, taken here as the
+    ' same change. The cell is dirty while its edited value differs from its value.
+    Private Sub GridMasSet_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridMasSet.CurrentCellDirtyStateChanged, GridMasSet.CellContentClick
         Dim Col As Integer = GridMasSet.CurrentCellAddress.X
         Dim Row As Integer = GridMasSet.CurrentCellAddress.Y
+        Dim dirty As Boolean = GridMasSet.IsCurrentCellInEditMode AndAlso Not Object.Equals(GridMasSet.CurrentCell.EditedFormattedValue, GridMasSet.CurrentCell.FormattedValue)
         Dim value As String
 
 
         ' Only the mark and deleteCnt change here. Rows are removed by cmdDelete, and only in
         ' 個人_Edit until saved.
         If Col = 削除_GridCol Then
-            If GridMasSet.IsCurrentCellDirty Then
+            If dirty Then
                 value = Trim(GridMasSet.Item(1, Row).Value)
-                If value <> "1" Then
+                ' A committed check holds the TrueValue "1" on Windows and True under Mono.
+                If value <> "1" And value <> "True" Then
                     GridMasSet.Item(1, Row).Value = True
                     個人_Edit(Row).削除マーク = 1
                     deleteCnt = deleteCnt + 1
@@ -1031,7 +1046,7 @@ L0:
             End If
         End If
         If Col = 対象_GridCol Then
-            If GridMasSet.IsCurrentCellDirty Then
+            If dirty Then
 
 
                 Dim c1, i As Short
