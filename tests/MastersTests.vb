@@ -105,7 +105,7 @@ Public Class MastersTests
         Staff("02", "000004", "000000004", "0")
         Dim f As frmMasSet = OpenStaff()
         Dim g As DataGridView = f.GridMasSet
-        For Each number As String In {"101", "0"}
+        For Each number As String In {"101", "1234567890"}
             Using boxes As New MessageBoxes(DialogResult.OK, DialogResult.OK, DialogResult.OK)
                 EnterCell(g, 6, 1, number)
                 Assert.AreEqual(BadCardNo, boxes.Texts.Last(), number)
