@@ -187,13 +187,13 @@ Partial Friend Class frmFileOut
 					' Prm2 follows the opt給与ソフト index. Any other value keeps the FileName and
 					' Filter left from earlier use of the dialog.
 					Select Case 出力ファイル.Prm2
-						Case 0
+						Case 1
 							CommonDialog1Save.FileName = "kintai"
 							CommonDialog1Save.Filter = Ini_Ext_給与奉行
-						Case 1
+						Case 2
 							CommonDialog1Save.FileName = Ini_Fname_PCA給与
 							CommonDialog1Save.Filter = Ini_Ext_PCA給与
-						Case 2
+						Case 0
 							CommonDialog1Save.FileName = "kintai"
 							CommonDialog1Save.Filter = Ini_Ext_給料王
 					End Select
@@ -236,7 +236,7 @@ L100:
 		
 		Temp = CommonDialog1Save.FileName
 		' Strips the file name, for example "C:\out\kintai.txt" becomes "C:\out".
-		idx = InStrRev(Temp, "\")
+		idx = InStrRev(Temp, System.IO.Path.DirectorySeparatorChar)
 		If idx > 0 Then 'フォルダーが存在
 			strPath = Strings.Left(Temp, idx - 1)
 		End If

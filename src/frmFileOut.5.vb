@@ -144,7 +144,7 @@ Partial Friend Class frmFileOut
 			Print(F_No, VB6.Format(DB_FILE.個人(intIndex).社員番号, "000000"))
 			Print(F_No, TAB, RTrim(DB_FILE.個人(intIndex).氏名))
 			
-			空白数 = 18 - System.Text.Encoding.Default.GetByteCount(RTrim(DB_FILE.個人(intIndex).氏名))
+			空白数 = 18 - System.Text.Encoding.GetEncoding(932).GetByteCount(RTrim(DB_FILE.個人(intIndex).氏名))
 			
 			Print(F_No, SPC(空白数), RTrim(DB_FILE.個人(intIndex).区分))
 			

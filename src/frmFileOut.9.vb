@@ -148,7 +148,7 @@ FileError:
 			tmp = Int(DB_FILE.個人(I).区分)
 			Call Calculate.打刻カード_計算(tmp)
 
-			Print(F_No, Format("0000", Microsoft.VisualBasic.Right(DB_FILE.個人(I).社員番号, 4)))
+			Print(F_No, VB6.Format(Microsoft.VisualBasic.Right(DB_FILE.個人(I).社員番号, 4), "0000"))
 
 			If Calculate.就業_回数 <> "0" Then
 				' Appending "00" scales the count by 100 in the text, e.g. 5 becomes "     500".
