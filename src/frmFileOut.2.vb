@@ -358,11 +358,11 @@ Partial Friend Class frmFileOut
                             ' A Prm2 outside 0 to 2 writes nothing, yet the file is still created
                             ' and success is reported.
                             Select Case 出力ファイル.Prm2
-                                Case 1
-                                    Write_給与奉行_DAT()
-                                Case 2
-                                    Write_給与2000_TXT()
                                 Case 0
+                                    Write_給与奉行_DAT()
+                                Case 1
+                                    Write_給与2000_TXT()
+                                Case 2
                                     Write_給料王_TXT()
                             End Select
                         End If

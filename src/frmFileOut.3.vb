@@ -187,13 +187,13 @@ Partial Friend Class frmFileOut
 					' Prm2 follows the opt給与ソフト index. Any other value keeps the FileName and
 					' Filter left from earlier use of the dialog.
 					Select Case 出力ファイル.Prm2
-						Case 1
+						Case 0
 							CommonDialog1Save.FileName = "kintai"
 							CommonDialog1Save.Filter = Ini_Ext_給与奉行
-						Case 2
+						Case 1
 							CommonDialog1Save.FileName = Ini_Fname_PCA給与
 							CommonDialog1Save.Filter = Ini_Ext_PCA給与
-						Case 0
+						Case 2
 							CommonDialog1Save.FileName = "kintai"
 							CommonDialog1Save.Filter = Ini_Ext_給料王
 					End Select
