@@ -1,0 +1,112 @@
+Imports System.Drawing
+Imports System.IO
+Imports System.Linq
+Imports excite100
+Imports excite100.My
+
+''' <summary>Editing and viewing punches: 個人修正 (frmKojinEdit), 一覧修正 (frmListEdit), 打刻情報 (frmTimeLogInf).</summary>
+<TestFixture, Apartment(Threading.ApartmentState.STA)>
+Public Class EditTests
+    Const MonthFile As String = "202611excite.mdb"
+    Const Yamada As String = "F01000000001"
+    Const Suzuki As String = "F01000000002"
+
+    <SetUp>
+    Public Sub Fresh()
+        TestEnv.FreshData()
+        TestEnv.OpenMonth("2026", "11")
+        ' Two staff on shift 01: 08:30-17:30, break 12:00-13:00, 早出 07:00-08:30, 残業 17:30-22:00,
+        ' 残業基準時数 08:00, every unit 1 minute. The period of November with closing day 20 is 10/21-11/20.
+        TestEnv.Query(MonthFile, "insert into 個人 values ('01','1','山田','Calcolo100','01','000000001','01','1','" & Yamada & "')")
+        TestEnv.Query(MonthFile, "insert into 個人 values ('02','2','鈴木','Calcolo100','01','000000002','01','1','" & Suzuki & "')")
+        TestEnv.Query(MonthFile, "insert into 区分 values ('01','08:30','17:30','  :  ','  :  ','12:00','13:00','  :  ','  :  ','  :  ','  :  ','07:00','08:30','17:30','22:00','  :  ','  :  ','0：時刻丸め','01分','01分','01分','08:00')")
+        Punch("11", "02", "08", "25", Yamada, "0")
+        Punch("11", "02", "17", "40", Yamada, "1")
+    End Sub
+
+    ''' <summary>One punch as data collection leaves it in the month's タイムカード and タイムカードテンプ.</summary>
+    Private Shared Sub Punch(month As String, day As String, hour As String, minute As String, id As String, inOut As String)
+        For Each table As String In {"タイムカード", "タイムカードテンプ"}
+            TestEnv.Query(MonthFile, "insert into " & table & " values ('" & month & "','" & day & "','" & hour & "','" & minute & "','00','" & id & "','" & inOut & "','00','0')")
+        Next
+    End Sub
+
+    ''' <summary>The punches of a person's day in the month's タイムカード, "hh:mm/入退/異例コード" in time order.</summary>
+    Private Shared Function Punches(month As String, day As String, id As String) As String
+        Return TestEnv.Query(MonthFile, "select group_concat(時 || ':' || 分 || '/' || 入退 || '/' || 異例コード, ' ') from (select * from タイムカード where 月='" & month & "' and 日='" & day & "' and IDコード='" & id & "' order by 時, 分)")
+    End Function
+
+    <Test>
+    Public Sub KojinEdit_shows_the_card_and_saves_a_corrected_day()
+        MyProject.Forms.MDIForm1.mnuKojinEdit_Click(Nothing, EventArgs.Empty)
+        Dim f As frmKojinEdit = MyProject.Forms.frmKojinEdit
+        Assert.AreEqual("1 山田", f.cbo社員番号.Text)
+        ' Slots 0-10 are 10/21-10/31, slot 11 is empty, slots 12-31 are 11/01-11/20.
+        Assert.AreEqual(" 2026年10月21日", f.lbl日付(0).Text)
+        Assert.IsFalse(f.txt入1(11).Enabled)
+        Assert.AreEqual(" 2026年11月02日", f.lbl日付(13).Text)
+        ' The day checked by hand: 08:25-17:40 gives 就業 8:00, 残業 0:10, 早出 0:05, 合計 8:15.
+        Assert.AreEqual("08:25 17:40", f.txt入1(13).Text & " " & f.txt退1(13).Text)
+        Assert.AreEqual(" 8:00| 0:10| 0:05| 8:15", String.Join("|", f.lbl就業(13).Text, f.lbl残業(13).Text, f.lbl早出(13).Text, f.lbl合計(13).Text))
+        Assert.AreEqual("  8:15", f.lbl勤務_合計.Text)
+
+        ' 11/03 corrected: "830" becomes 08:30 in red; 再計算 writes the day and recalculates.
+        f.txt入1(14).Focus()
+        f.txt入1(14).Text = "830"
+        f.txt退1(14).Focus()
+        Assert.AreEqual("08:30", f.txt入1(14).Text)
+        Assert.AreEqual(Color.Red, f.txt入1(14).ForeColor)
+        f.txt退1(14).Text = "1730"
+        f.cmdReCalc.Focus()
+        f.cmdReCalc.PerformClick()
+        Assert.AreEqual("08:30/0/00 17:30/1/00", Punches("11", "03", Yamada))
+        Assert.AreEqual(Color.Black, f.txt入1(14).ForeColor)
+        Assert.AreEqual(" 8:00", f.lbl就業(14).Text)
+        Assert.AreEqual("2", f.lbl就業_回数.Text)
+        Assert.AreEqual(" 16:15", f.lbl勤務_合計.Text)
+    End Sub
+
+    <Test>
+    Public Sub KojinEdit_refuses_bad_times_and_asks_before_switching_person()
+        MyProject.Forms.MDIForm1.mnuKojinEdit_Click(Nothing, EventArgs.Empty)
+        Dim f As frmKojinEdit = MyProject.Forms.frmKojinEdit
+        ' A time past 71:59 or minutes past 59 is refused and the old value restored.
+        f.txt入1(13).Focus()
+        f.txt入1(13).Text = "0860"
+        Using boxes As New MessageBoxes(DialogResult.OK)
+            f.txt退1(13).Focus()
+            StringAssert.StartsWith("時刻が正しくセットされていません。（00:00 ～ 71:59）", boxes.Texts.Single())
+        End Using
+        Assert.AreEqual("08:25", f.txt入1(13).Text)
+        ' So is an in after the out.
+        f.txt入1(13).Focus()
+        f.txt入1(13).Text = "1800"
+        Using boxes As New MessageBoxes(DialogResult.OK)
+            f.txt退1(13).Focus()
+            StringAssert.StartsWith("時刻が正しくセットされていません。（入1 < 退1 < 入2 < 退2）", boxes.Texts.Single())
+        End Using
+        Assert.AreEqual("08:25", f.txt入1(13).Text)
+        Assert.AreEqual(Color.Black, f.txt入1(13).ForeColor)
+
+        ' A change, then another person: No keeps the database as it was.
+        f.txt退1(13).Focus()
+        f.txt退1(13).Text = "1800"
+        f.txt入2(13).Focus()
+        Using boxes As New MessageBoxes(DialogResult.No)
+            f.cbo社員番号.SelectedIndex = 1
+            Assert.AreEqual("変更した時刻を保存します。よろしいですか？", boxes.Texts.Single())
+        End Using
+        Assert.AreEqual("08:25/0/00 17:40/1/00", Punches("11", "02", Yamada))
+        Assert.AreEqual("", f.txt入1(13).Text.Trim(" "c, ":"c))
+        ' Back to the first person without a change asks nothing; a change saved with Yes is written.
+        f.cbo社員番号.SelectedIndex = 0
+        f.txt退1(13).Focus()
+        f.txt退1(13).Text = "1800"
+        f.txt入2(13).Focus()
+        Using boxes As New MessageBoxes(DialogResult.Yes)
+            f.cbo社員番号.SelectedIndex = 1
+            Assert.AreEqual(1, boxes.Texts.Count)
+        End Using
+        Assert.AreEqual("08:25/0/00 18:00/1/00", Punches("11", "02", Yamada))
+    End Sub
+End Class
