@@ -56,12 +56,12 @@ Partial Friend Class frmKojinEdit
             With 打刻日付(idx)
                 If .年 Then
                     Select Case 打刻日付(idx).休日指定
-                        ' These are OLE colours in BGR order, so &HFF is red. &H80000005 is the
+                        ' These are OLE colours in BGR order, so &HFF is red. Other days take the
                         ' system window background colour.
                         Case "休日" : lbl曜日(idx).BackColor = System.Drawing.ColorTranslator.FromOle(&HFF&)
                         Case "法定外" : lbl曜日(idx).BackColor = System.Drawing.ColorTranslator.FromOle(&HFF9090)
                         Case "特日" : lbl曜日(idx).BackColor = System.Drawing.ColorTranslator.FromOle(&HCC99&)
-                        Case Else : lbl曜日(idx).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+                        Case Else : lbl曜日(idx).BackColor = System.Drawing.SystemColors.Window
                     End Select
                     lbl日付(idx).Text = " " & VB6.Format(.年, "0000") & "年" & VB6.Format(.月, "00") & "月" & VB6.Format(.日, "00") & "日"
                     ' CDate parses a "yyyy/m/d" string here, so the result depends on the

@@ -26,11 +26,11 @@ Friend Class frmDateSelect
     Dim DspChgFlag As Boolean
 
     ''' <summary>
-    ''' These are OLE colours read through FromOle. The high bit on COLOR_CUR_OFF marks a system
-    ''' colour index, not an RGB value.
+    ''' These are OLE colours read through FromOle. COLOR_CUR_OFF is the system button face colour,
+    ''' taken through ToOle because Mono's FromOle reads a system colour index as an RGB value.
     ''' </summary>
     Const COLOR_CUR_ON As Integer = &HFFFFC0
-    Const COLOR_CUR_OFF As Integer = &H8000000F
+    ReadOnly COLOR_CUR_OFF As Integer = System.Drawing.ColorTranslator.ToOle(System.Drawing.SystemColors.Control)
 
     Private Sub frmDateSelect_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 

@@ -249,4 +249,10 @@ Partial Friend Class frmListEdit
 		End Select
 	End Sub
 	
+	Private Sub VScroll1_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles VScroll1.ValueChanged
+		' The Enter handlers set Value to keep the focused row in view; as VB6's Change event did,
+		' that moves the sheet.
+		VScroll1_Change(VScroll1.Value)
+	End Sub
+	
 End Class

@@ -71,6 +71,8 @@ Namespace Microsoft.VisualBasic.PowerPacks
         End Sub
 
         Friend MustOverride Sub Draw(g As Graphics)
+
+        Friend MustOverride Sub Scale(factor As SizeF)
     End Class
 
     ''' <summary>
@@ -124,6 +126,14 @@ Namespace Microsoft.VisualBasic.PowerPacks
             Using pen As New Pen(BorderColor)
                 g.DrawLine(pen, mX1, mY1, mX2, mY2)
             End Using
+        End Sub
+
+        Friend Overrides Sub Scale(factor As SizeF)
+            mX1 = CInt(mX1 * factor.Width)
+            mX2 = CInt(mX2 * factor.Width)
+            mY1 = CInt(mY1 * factor.Height)
+            mY2 = CInt(mY2 * factor.Height)
+            Changed()
         End Sub
     End Class
 
@@ -190,6 +200,12 @@ Namespace Microsoft.VisualBasic.PowerPacks
             Using pen As New Pen(BorderColor)
                 g.DrawRectangle(pen, mLocation.X, mLocation.Y, mSize.Width - 1, mSize.Height - 1)
             End Using
+        End Sub
+
+        Friend Overrides Sub Scale(factor As SizeF)
+            mLocation = New Point(CInt(mLocation.X * factor.Width), CInt(mLocation.Y * factor.Height))
+            mSize = New Size(CInt(mSize.Width * factor.Width), CInt(mSize.Height * factor.Height))
+            Changed()
         End Sub
     End Class
 

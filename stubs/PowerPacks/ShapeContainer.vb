@@ -22,6 +22,14 @@ Namespace Microsoft.VisualBasic.PowerPacks
             End Get
         End Property
 
+        ''' <summary>The form's automatic scaling scales the shapes with the controls.</summary>
+        Protected Overrides Sub ScaleControl(factor As SizeF, specified As BoundsSpecified)
+            MyBase.ScaleControl(factor, specified)
+            For Each s As Shape In mShapes
+                s.Scale(factor)
+            Next
+        End Sub
+
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
             For i As Integer = mShapes.Count - 1 To 0 Step -1
