@@ -64,6 +64,13 @@ Public Class EditTests
         Assert.AreEqual(" 8:00", f.lbl就業(14).Text)
         Assert.AreEqual("2", f.lbl就業_回数.Text)
         Assert.AreEqual(" 16:15", f.lbl勤務_合計.Text)
+
+        ' 後半 shows slots 16-31, 前半 slots 0-15.
+        f.cmdAfter.PerformClick()
+        Assert.AreEqual(Microsoft.VisualBasic.Compatibility.VB6.TwipsToPixelsY(-4320), f.picSheet.Top)
+        Assert.IsTrue(f.txt入1(16).TabStop And Not f.txt入1(0).TabStop)
+        f.cmdBefore.PerformClick()
+        Assert.AreEqual(0, f.picSheet.Top)
     End Sub
 
     <Test>
