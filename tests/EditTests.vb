@@ -1,5 +1,4 @@
 Imports System.Drawing
-Imports System.IO
 Imports System.Linq
 Imports excite100
 Imports excite100.My
