@@ -1,0 +1,165 @@
+Imports System.IO
+Imports System.Linq
+Imports System.Reflection
+Imports excite100
+Imports excite100.My
+
+''' <summary>Printing: 帳票印刷, the staff master lists and the shift list, each read back from the PDF the queue writes.</summary>
+<TestFixture, Apartment(Threading.ApartmentState.STA)>
+Public Class PrintTests
+    Private Shared ReadOnly PdfDir As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+
+    <SetUp>
+    Public Sub Fresh()
+        TestEnv.FreshData()
+        TestEnv.OpenMonth("2026", "11")
+    End Sub
+
+    <Test>
+    Public Sub Shift_list_prints_the_shifts()
+        TestEnv.Query("202611excite.mdb", "insert into 区分 values ('03','08:30','17:30','08:30','17:30','12:00','13:00','  :  ','  :  ','  :  ','  :  ','07:00','08:30','17:30','22:00','22:00','29:00','1：時数丸め','15分','05分','30分','08:00')")
+        MyProject.Forms.MDIForm1.mnuKubunSet_Click(Nothing, EventArgs.Empty)
+        Dim text As String = PrintedText(Sub() TestEnv.Click(MyProject.Forms.frmKubunSet.cmdPrint))
+        StringAssert.Contains("2026年11月度 勤務区分 一覧", text)
+        StringAssert.Contains("08:30 ～ 17:30", text)
+    End Sub
+
+    <Test>
+    Public Sub Staff_master_list_prints_40_a_page()
+        AddStaff(41)
+        MyProject.Forms.MDIForm1.mnuMasSet_Click(Nothing, EventArgs.Empty)
+        Dim pages As String() = PrintedText(Sub() TestEnv.Click(MyProject.Forms.frmMasSet.cmdPrint)).Split(ControlChars.FormFeed)
+        StringAssert.Contains("2026年11月度", pages(0))
+        StringAssert.Contains("個人マスターリスト", pages(0))
+        StringAssert.Contains("ページ 1/2", pages(0))
+        StringAssert.Contains("000040", pages(0))
+        StringAssert.DoesNotContain("000041", pages(0))
+        StringAssert.Contains("ページ 2/2", pages(1))
+        StringAssert.Contains("000041", pages(1))
+        StringAssert.Contains("社員41", pages(1))
+        StringAssert.Contains("あり", pages(1))
+    End Sub
+
+    <Test>
+    Public Sub Card_number_screen_prints_the_staff_master_list()
+        AddStaff(2)
+        MyProject.Forms.MDIForm1.mnuDataInput_Click(Nothing, EventArgs.Empty)
+        TestEnv.Click(MyProject.Forms.frmDataInput.cmdCardSet)
+        Dim text As String = PrintedText(Sub() TestEnv.Click(MyProject.Forms.frmCardSet.cmdPrint))
+        StringAssert.Contains("個人マスターリスト", text)
+        StringAssert.Contains("ページ 1/1", text)
+        StringAssert.Contains("社員2", text)
+        StringAssert.Contains("000000002", text)
+    End Sub
+
+    <Test>
+    Public Sub Personal_list_prints_a_page_per_staff_member()
+        AddShift()
+        AddStaff(2)
+        AddPunches("000000001", "11", "02", "08:25", "17:40")
+        Dim form As frmListPrint = OpenListPrint()
+        Dim pages As String() = PrintedText(Sub() TestEnv.Click(form.cmdPrint)).Split(ControlChars.FormFeed)
+        StringAssert.Contains("2026年11月 勤務個人リスト", pages(0))
+        StringAssert.Contains("000001", pages(0))
+        StringAssert.Contains("社員1", pages(0))
+        StringAssert.Contains("10月21日(水)", pages(0))
+        StringAssert.Contains("11月20日(金)", pages(0))
+        StringAssert.IsMatch("11月02日\(月\) +08:25 +17:40 +8:00 +0:10 +0:05 +8:15", pages(0))
+        StringAssert.IsMatch("回数 +1 +1 +1 +1", pages(0))
+        StringAssert.IsMatch("合計 +8:00 +0:10 +0:05 +8:15", pages(0))
+        StringAssert.Contains("社員2", pages(1))
+        StringAssert.DoesNotContain("08:25", pages(1))
+    End Sub
+
+    Private Shared Function OpenListPrint() As frmListPrint
+        MyProject.Forms.MDIForm1.mnuListPrint_Click(Nothing, EventArgs.Empty)
+        Return MyProject.Forms.frmListPrint
+    End Function
+
+    ''' <summary>Shift 03: 08:30-17:30, break 12:00-13:00, 早出 07:00-08:30, 残業 17:30-22:00 over 8 hours, 1-minute units.</summary>
+    Private Shared Sub AddShift()
+        TestEnv.Query("202611excite.mdb", "insert into 区分 values ('03','08:30','17:30','08:30','17:30','12:00','13:00','  :  ','  :  ','  :  ','  :  ','07:00','08:30','17:30','22:00','  :  ','  :  ','0：時刻丸め','01分','01分','01分','08:00')")
+    End Sub
+
+    ''' <summary>An in and an out punch of one card on one day, as データ処理 leaves them in タイムカード.</summary>
+    Private Shared Sub AddPunches(card As String, month As String, day As String, inTime As String, outTime As String)
+        TestEnv.Query("202611excite.mdb", String.Format("insert into タイムカード values ('{0}','{1}','{2}','{3}','00','F01{4}','0','00',''), ('{0}','{1}','{5}','{6}','00','F01{4}','1','00','')",
+                                                        month, day, inTime.Substring(0, 2), inTime.Substring(3, 2), card, outTime.Substring(0, 2), outTime.Substring(3, 2)))
+    End Sub
+
+    ''' <summary>
+    ''' Staff 000001.. with card numbers 1.., shift 03 and 対象 set, written to the month file as the
+    ''' program writes 個人.
+    ''' </summary>
+    Private Shared Sub AddStaff(count As Integer)
+        For i As Integer = 1 To count
+            TestEnv.Query("202611excite.mdb", String.Format("insert into 個人 values ('{0:00}','{0:000000}','社員{0}','Calcolo100','01','{0:000000000}','03','1','F01{0:000000000}')", i))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Runs the print, answering the print dialog with the PDF queue, and returns the text of the PDF
+    ''' the job leaves in ~/PDF.
+    ''' </summary>
+    Private Shared Function PrintedText(print As Action) As String
+        Dim before As New HashSet(Of String)(Directory.GetFiles(PdfDir))
+        Using New PrintDialogAnswer("PDF")
+            print()
+        End Using
+        Dim pdf As String = Nothing
+        Dim waited As New Stopwatch()
+        waited.Start()
+        Do
+            Threading.Thread.Sleep(200)
+            pdf = Directory.GetFiles(PdfDir).FirstOrDefault(Function(f) Not before.Contains(f))
+            If pdf IsNot Nothing AndAlso Complete(pdf) Then Exit Do
+            If waited.ElapsedMilliseconds > 30000 Then Assert.Fail("no PDF came out of the queue")
+        Loop
+        Dim p As New Process()
+        p.StartInfo = New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        p.Start()
+        Dim text As String = p.StandardOutput.ReadToEnd()
+        p.WaitForExit()
+        Return text
+    End Function
+
+    ''' <summary>cups-pdf writes the file while it converts: it is complete once it ends with the PDF trailer.</summary>
+    Private Shared Function Complete(pdf As String) As Boolean
+        Try
+            Dim bytes As Byte() = File.ReadAllBytes(pdf)
+            Return bytes.Length > 0 AndAlso Text.Encoding.ASCII.GetString(bytes, Math.Max(0, bytes.Length - 16), Math.Min(16, bytes.Length)).Contains("%%EOF")
+        Catch ex As IOException
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>Answers the print dialog when it opens: picks the queue and presses OK.</summary>
+    Private Class PrintDialogAnswer
+        Implements IDisposable
+        Private ReadOnly queue As String
+        Private WithEvents timer As New Timer With {.Interval = 50}
+
+        Public Sub New(queue As String)
+            Me.queue = queue
+            timer.Start()
+        End Sub
+
+        Private Sub timer_Tick(sender As Object, e As EventArgs) Handles timer.Tick
+            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                If f.GetType().Name = "DialogForm" AndAlso f.Visible Then
+                    Dim dialog As Object = GetType(CommonDialog).GetNestedType("DialogForm", BindingFlags.NonPublic).GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+                    If TypeOf dialog Is PrintDialog Then
+                        Dim combo As ComboBox = CType(GetType(PrintDialog).GetField("printer_combo", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog), ComboBox)
+                        combo.SelectedItem = queue
+                        CType(GetType(PrintDialog).GetField("accept_button", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog), Button).PerformClick()
+                    End If
+                End If
+            Next
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            timer.Stop()
+            timer.Dispose()
+        End Sub
+    End Class
+End Class
