@@ -1,6 +1,7 @@
 Imports System.IO
 Imports System.Linq
 Imports System.Reflection
+Imports System.Text.RegularExpressions
 Imports excite100
 Imports excite100.My
 
@@ -20,8 +21,8 @@ Public Class PrintTests
         TestEnv.Query("202611excite.mdb", "insert into 区分 values ('03','08:30','17:30','08:30','17:30','12:00','13:00','  :  ','  :  ','  :  ','  :  ','07:00','08:30','17:30','22:00','22:00','29:00','1：時数丸め','15分','05分','30分','08:00')")
         MyProject.Forms.MDIForm1.mnuKubunSet_Click(Nothing, EventArgs.Empty)
         Dim text As String = PrintedText(Sub() TestEnv.Click(MyProject.Forms.frmKubunSet.cmdPrint))
-        StringAssert.Contains("2026年11月度 勤務区分 一覧", text)
-        StringAssert.Contains("08:30 ～ 17:30", text)
+        StringAssert.Contains("2026年11月度勤務区分一覧", text)
+        StringAssert.Contains(Row("就業時間", "08:30～17:30"), text)
     End Sub
 
     <Test>
@@ -31,13 +32,11 @@ Public Class PrintTests
         Dim pages As String() = PrintedText(Sub() TestEnv.Click(MyProject.Forms.frmMasSet.cmdPrint)).Split(ControlChars.FormFeed)
         StringAssert.Contains("2026年11月度", pages(0))
         StringAssert.Contains("個人マスターリスト", pages(0))
-        StringAssert.Contains("ページ 1/2", pages(0))
-        StringAssert.Contains("000040", pages(0))
-        StringAssert.DoesNotContain("000041", pages(0))
-        StringAssert.Contains("ページ 2/2", pages(1))
-        StringAssert.Contains("000041", pages(1))
-        StringAssert.Contains("社員41", pages(1))
-        StringAssert.Contains("あり", pages(1))
+        StringAssert.Contains("ページ1/2", pages(0))
+        StringAssert.Contains(Row("40", "000040", "社員40", "000000040", "03", "あり"), pages(0))
+        StringAssert.DoesNotContain("社員41", pages(0))
+        StringAssert.Contains("ページ2/2", pages(1))
+        StringAssert.Contains(Row("41", "000041", "社員41", "000000041", "03", "あり"), pages(1))
     End Sub
 
     <Test>
@@ -47,9 +46,8 @@ Public Class PrintTests
         TestEnv.Click(MyProject.Forms.frmDataInput.cmdCardSet)
         Dim text As String = PrintedText(Sub() TestEnv.Click(MyProject.Forms.frmCardSet.cmdPrint))
         StringAssert.Contains("個人マスターリスト", text)
-        StringAssert.Contains("ページ 1/1", text)
-        StringAssert.Contains("社員2", text)
-        StringAssert.Contains("000000002", text)
+        StringAssert.Contains("ページ1/1", text)
+        StringAssert.Contains(Row("2", "000002", "社員2", "000000002", "03", "あり"), text)
     End Sub
 
     <Test>
@@ -59,17 +57,83 @@ Public Class PrintTests
         AddPunches("000000001", "11", "02", "08:25", "17:40")
         Dim form As frmListPrint = OpenListPrint()
         Dim pages As String() = PrintedText(Sub() TestEnv.Click(form.cmdPrint)).Split(ControlChars.FormFeed)
-        StringAssert.Contains("2026年11月 勤務個人リスト", pages(0))
-        StringAssert.Contains("000001", pages(0))
-        StringAssert.Contains("社員1", pages(0))
+        StringAssert.Contains("2026年11月勤務個人リスト", pages(0))
+        StringAssert.Contains(Row("000001", "社員1", "000000001", "03", "あり"), pages(0))
         StringAssert.Contains("10月21日(水)", pages(0))
         StringAssert.Contains("11月20日(金)", pages(0))
-        StringAssert.IsMatch("11月02日\(月\) +08:25 +17:40 +8:00 +0:10 +0:05 +8:15", pages(0))
-        StringAssert.IsMatch("回数 +1 +1 +1 +1", pages(0))
-        StringAssert.IsMatch("合計 +8:00 +0:10 +0:05 +8:15", pages(0))
+        StringAssert.Contains(Row("11月02日(月)", "08:25", "17:40", "8:00", "0:10", "0:05", "8:15"), pages(0))
+        StringAssert.Contains(Row("回数", "1", "1", "1", "1"), pages(0))
+        StringAssert.Contains(Row("合計", "8:00", "0:10", "0:05", "8:15"), pages(0))
         StringAssert.Contains("社員2", pages(1))
         StringAssert.DoesNotContain("08:25", pages(1))
     End Sub
+
+    <Test>
+    Public Sub Personal_list_prints_one_a_range_or_the_picked_staff()
+        AddStaff(3)
+        Dim form As frmListPrint = OpenListPrint()
+        form.Option2(1).Checked = True
+        form.Combo1.SelectedIndex = 1
+        Assert.AreEqual({"000002"}, StaffOnPages(PrintedText(Sub() TestEnv.Click(form.cmdPrint))))
+
+        form.Option2(2).Checked = True
+        form.Combo2(1).SelectedIndex = 1
+        form.Combo2(0).SelectedIndex = 0
+        Assert.AreEqual({"000001", "000002"}, StaffOnPages(PrintedText(Sub() TestEnv.Click(form.cmdPrint))))
+
+        form.Option3(1).Checked = True
+        form.List1.SetItemChecked(0, True)
+        form.List1.SetItemChecked(2, True)
+        Assert.AreEqual({"000001", "000003"}, StaffOnPages(PrintedText(Sub() TestEnv.Click(form.cmdPrint))))
+    End Sub
+
+    <Test>
+    Public Sub Daily_list_prints_one_day_or_several_with_50_staff_a_page()
+        AddShift()
+        AddStaff(51)
+        AddPunches("000000001", "11", "02", "08:25", "17:40")
+        AddPunches("000000051", "11", "02", "08:30", "17:30")
+        Dim form As frmListPrint = OpenListPrint()
+        form.Option1(1).Checked = True
+        form.cboDate1.SelectedIndex = 12
+        Dim pages As String() = PrintedText(Sub() TestEnv.Click(form.cmdPrint)).Split(ControlChars.FormFeed)
+        StringAssert.Contains("2026年11月勤務日報リスト", pages(0))
+        StringAssert.Contains("2026年11月02日(月)", pages(0))
+        StringAssert.Contains("ページ1/2", pages(0))
+        StringAssert.Contains(Row("000001", "社員1", "03", "08:25", "17:40", "8:00", "0:10", "0:05", "8:15"), pages(0))
+        StringAssert.Contains(Row("000050", "社員50", "03"), pages(0))
+        StringAssert.Contains("ページ2/2", pages(1))
+        StringAssert.Contains(Row("000051", "社員51", "03", "08:30", "17:30", "8:00", "8:00"), pages(1))
+        StringAssert.Contains(Row("人数", "2", "1", "1", "2"), pages(1))
+        StringAssert.Contains(Row("合計", "16:00", "0:10", "0:05", "16:15"), pages(1))
+
+        form.Option4(2).Checked = True
+        form.cboDate2(0).SelectedIndex = 12
+        form.cboDate2(1).SelectedIndex = 13
+        pages = PrintedText(Sub() TestEnv.Click(form.cmdPrint)).Split(ControlChars.FormFeed)
+        Assert.AreEqual({"11月02日", "11月02日", "11月03日", "11月03日"}, DaysOnPages(pages))
+
+        form.Option5(1).Checked = True
+        form.List2.SetItemChecked(0, True)
+        form.List2.SetItemChecked(30, True)
+        pages = PrintedText(Sub() TestEnv.Click(form.cmdPrint)).Split(ControlChars.FormFeed)
+        Assert.AreEqual({"10月21日", "10月21日", "11月20日", "11月20日"}, DaysOnPages(pages))
+    End Sub
+
+    ''' <summary>A printed row as the PDF's text gives it: the cells one after the other.</summary>
+    Private Shared Function Row(ParamArray cells As String()) As String
+        Return String.Join("", cells)
+    End Function
+
+    ''' <summary>The staff number on each page of a personal list.</summary>
+    Private Shared Function StaffOnPages(text As String) As String()
+        Return text.Split(ControlChars.FormFeed).Where(Function(p) p.Trim() <> "").Select(Function(p) Regex.Match(p, "^(\d{6})社員", RegexOptions.Multiline).Groups(1).Value).ToArray()
+    End Function
+
+    ''' <summary>The day printed on each page of a daily list.</summary>
+    Private Shared Function DaysOnPages(pages As String()) As String()
+        Return pages.Where(Function(p) p.Trim() <> "").Select(Function(p) Regex.Match(p, "年(\d\d月\d\d日)\(").Groups(1).Value).ToArray()
+    End Function
 
     Private Shared Function OpenListPrint() As frmListPrint
         MyProject.Forms.MDIForm1.mnuListPrint_Click(Nothing, EventArgs.Empty)
@@ -120,7 +184,9 @@ Public Class PrintTests
         p.Start()
         Dim text As String = p.StandardOutput.ReadToEnd()
         p.WaitForExit()
-        Return text
+        ' pdftotext puts spaces where it sees gaps between runs of glyphs, and the runs change with the
+        ' fallback fonts (Latin and Japanese come from different ones), so the spaces are taken out.
+        Return Regex.Replace(text, "[ 　]+", "")
     End Function
 
     ''' <summary>cups-pdf writes the file while it converts: it is complete once it ends with the PDF trailer.</summary>
