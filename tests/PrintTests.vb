@@ -135,6 +135,81 @@ Public Class PrintTests
         Return pages.Where(Function(p) p.Trim() <> "").Select(Function(p) Regex.Match(p, "年(\d\d月\d\d日)\(").Groups(1).Value).ToArray()
     End Function
 
+    <Test>
+    Public Sub Printing_is_refused_with_nothing_to_print_or_no_printer()
+        AddStaff(1)
+        Dim form As frmListPrint = OpenListPrint()
+        Dim jobs As Integer = CompletedJobs()
+        Using dialog As New PrintDialogAnswer(Nothing), boxes As New MessageBoxes(DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK)
+            form.Option2(2).Checked = True
+            form.Option3(1).Checked = True
+            TestEnv.Click(form.cmdPrint)
+            form.Option1(1).Checked = True
+            form.Option4(2).Checked = True
+            form.Option5(1).Checked = True
+            TestEnv.Click(form.cmdPrint)
+            Assert.AreEqual(0, dialog.Shown)
+
+            ' The dialog's Cancel prints nothing.
+            form.Option4(1).Checked = True
+            TestEnv.Click(form.cmdPrint)
+            Assert.AreEqual(1, dialog.Shown)
+
+            ' No printer: CUPS is asked at a server that is not there.
+            cupsSetServer("/nonexistent/cups.sock")
+            Try
+                TestEnv.Click(form.cmdPrint)
+            Finally
+                cupsSetServer(Nothing)
+            End Try
+
+            ' The staff member is no longer a target: the next visit to the screen finds no one to print.
+            TestEnv.Query("202611excite.mdb", "update 個人 set 対象 = '0'")
+            MyProject.Forms.MDIForm1.mnuListPrint_Click(Nothing, EventArgs.Empty)
+            TestEnv.Click(form.cmdPrint)
+            Assert.AreEqual(1, dialog.Shown)
+            Assert.AreEqual(4, boxes.Texts.Count)
+            StringAssert.StartsWith("社員番号指定を行って下さい", boxes.Texts(0))
+            StringAssert.StartsWith("日付け指定を行って下さい", boxes.Texts(1))
+            StringAssert.StartsWith("プリンタがインストールされていません。", boxes.Texts(2))
+            StringAssert.StartsWith("個人マスターに対象となるデータが存在しません。", boxes.Texts(3))
+        End Using
+        Assert.AreEqual(jobs, CompletedJobs())
+    End Sub
+
+    <Test>
+    Public Sub The_printer_picked_in_the_dialog_prints_and_the_default_comes_back()
+        ' A second queue, so that the pick is not the default.
+        Run("lpadmin", "-p PDF2 -v cups-pdf:/ -E -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd")
+        Try
+            MyProject.Forms.MDIForm1.mnuKubunSet_Click(Nothing, EventArgs.Empty)
+            StringAssert.Contains("勤務区分一覧", PrintedText(Sub() TestEnv.Click(MyProject.Forms.frmKubunSet.cmdPrint), "PDF2"))
+            StringAssert.StartsWith("PDF2-", Run("lpstat", "-W completed -o PDF2"))
+            StringAssert.EndsWith(": PDF", Run("lpstat", "-d").Trim())
+        Finally
+            Run("lpadmin", "-x PDF2")
+        End Try
+    End Sub
+
+    ''' <summary>Points this thread's CUPS client at another server; Nothing puts back the default.</summary>
+    <Runtime.InteropServices.DllImport("libcups.so.2")>
+    Private Shared Sub cupsSetServer(server As String)
+    End Sub
+
+    Private Shared Function CompletedJobs() As Integer
+        Return Run("lpstat", "-W completed -o").Split(ControlChars.Lf).Length
+    End Function
+
+    Private Shared Function Run(command As String, arguments As String) As String
+        Dim p As New Process()
+        p.StartInfo = New ProcessStartInfo(command, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        p.Start()
+        Dim output As String = p.StandardOutput.ReadToEnd()
+        p.WaitForExit()
+        Assert.AreEqual(0, p.ExitCode, command & " " & arguments)
+        Return output
+    End Function
+
     Private Shared Function OpenListPrint() As frmListPrint
         MyProject.Forms.MDIForm1.mnuListPrint_Click(Nothing, EventArgs.Empty)
         Return MyProject.Forms.frmListPrint
@@ -162,13 +237,14 @@ Public Class PrintTests
     End Sub
 
     ''' <summary>
-    ''' Runs the print, answering the print dialog with the PDF queue, and returns the text of the PDF
+    ''' Runs the print, answering the print dialog with the queue, and returns the text of the PDF
     ''' the job leaves in ~/PDF.
     ''' </summary>
-    Private Shared Function PrintedText(print As Action) As String
+    Private Shared Function PrintedText(print As Action, Optional queue As String = "PDF") As String
         Dim before As New HashSet(Of String)(Directory.GetFiles(PdfDir))
-        Using New PrintDialogAnswer("PDF")
+        Using dialog As New PrintDialogAnswer(queue)
             print()
+            Assert.AreEqual(1, dialog.Shown, "the print dialog")
         End Using
         Dim pdf As String = Nothing
         Dim waited As New Stopwatch()
@@ -199,10 +275,12 @@ Public Class PrintTests
         End Try
     End Function
 
-    ''' <summary>Answers the print dialog when it opens: picks the queue and presses OK.</summary>
+    ''' <summary>Answers the print dialog when it opens: picks the queue and presses OK, or presses Cancel for no queue.</summary>
     Private Class PrintDialogAnswer
         Implements IDisposable
+        Public Shown As Integer
         Private ReadOnly queue As String
+        Private answered As Form
         Private WithEvents timer As New Timer With {.Interval = 50}
 
         Public Sub New(queue As String)
@@ -211,17 +289,28 @@ Public Class PrintTests
         End Sub
 
         Private Sub timer_Tick(sender As Object, e As EventArgs) Handles timer.Tick
+            ' The dialog keeps its form from one showing to the next.
+            If answered IsNot Nothing AndAlso Not answered.Visible Then answered = Nothing
             For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                 If f.GetType().Name = "DialogForm" AndAlso f.Visible Then
                     Dim dialog As Object = GetType(CommonDialog).GetNestedType("DialogForm", BindingFlags.NonPublic).GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
-                    If TypeOf dialog Is PrintDialog Then
-                        Dim combo As ComboBox = CType(GetType(PrintDialog).GetField("printer_combo", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog), ComboBox)
-                        combo.SelectedItem = queue
-                        CType(GetType(PrintDialog).GetField("accept_button", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog), Button).PerformClick()
+                    If TypeOf dialog Is PrintDialog AndAlso f IsNot answered Then
+                        answered = f
+                        Shown += 1
+                        Dim button As String = "cancel_button"
+                        If queue IsNot Nothing Then
+                            CType(DialogField(dialog, "printer_combo"), ComboBox).SelectedItem = queue
+                            button = "accept_button"
+                        End If
+                        CType(DialogField(dialog, button), Button).PerformClick()
                     End If
                 End If
             Next
         End Sub
+
+        Private Shared Function DialogField(dialog As Object, name As String) As Object
+            Return GetType(PrintDialog).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)
+        End Function
 
         Public Sub Dispose() Implements IDisposable.Dispose
             timer.Stop()

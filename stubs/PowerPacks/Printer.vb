@@ -9,7 +9,7 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing.Compatibility.VB6
     ''' The VB6 Printer: text at CurrentX/CurrentY, lines, pages, in the units of ScaleMode.
     ''' </summary>
     Public Class Printer
-        Private WithEvents mDocument As New PrintDocument
+        Private WithEvents mDocument As PrintDocument
         Private ReadOnly mPages As New List(Of List(Of Action(Of Graphics)))
         Private mPrinting As Integer
         Private mPenPointsPerPixel As Single
@@ -30,6 +30,11 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing.Compatibility.VB6
         Public Property DrawWidth As Short = 1
 
         Public Sub New()
+            ' The printer is the default one now. Mono keeps the default it last read and reads it
+            ' again only when it lists the printers, so they are listed first: a default changed
+            ' since (WScript.Network.SetDefaultPrinter) is then the one printed on.
+            Dim installed As Integer = PrinterSettings.InstalledPrinters.Count
+            mDocument = New PrintDocument
             mPages.Add(New List(Of Action(Of Graphics)))
         End Sub
 
