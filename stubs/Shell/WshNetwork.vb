@@ -9,17 +9,20 @@ Namespace IWshRuntimeLibrary
     <ProgId("WScript.Network")>
     Public Class WshNetwork
 
-        ''' <summary>Makes the CUPS queue printerName the default printer (lpadmin -d); fails with
-        ''' lpadmin's message when CUPS refuses.</summary>
+        ''' <summary>Makes the CUPS queue printerName the user's default printer, as Windows does
+        ''' (lpoptions -d: the user's own setting, which needs no admin rights and goes before the
+        ''' server's default); fails with lpoptions' message when CUPS refuses.</summary>
         Public Sub SetDefaultPrinter(ByVal printerName As String)
-            Dim info As New ProcessStartInfo("lpadmin", "-d """ & printerName & """")
+            Dim info As New ProcessStartInfo("lpoptions", "-d """ & printerName & """")
             info.UseShellExecute = False
+            info.RedirectStandardOutput = True
             info.RedirectStandardError = True
             Using p As Process = Process.Start(info)
+                p.StandardOutput.ReadToEnd()
                 Dim message As String = p.StandardError.ReadToEnd()
                 p.WaitForExit()
                 If p.ExitCode <> 0 Then
-                    Throw New InvalidOperationException("lpadmin -d " & printerName & ": " & message.Trim())
+                    Throw New InvalidOperationException("lpoptions -d " & printerName & ": " & message.Trim())
                 End If
             End Using
         End Sub
