@@ -1,6 +1,6 @@
 ' Stand-in for the Visual Basic Power Packs VB6 Printer (Microsoft.VisualBasic.PowerPacks.Printing.Compatibility.VB6):
 ' the VB6 Printer object on System.Drawing.Printing. It records each page's text and lines and prints
-' the pages with a PrintDocument on the default printer at EndDoc.
+' the pages with a PrintDocument at EndDoc, on the printer that was the default when the Printer was made.
 Imports System.Drawing.Printing
 
 Namespace Microsoft.VisualBasic.PowerPacks.Printing.Compatibility.VB6
