@@ -115,8 +115,10 @@ Partial Friend Class frmDataList
         Next
         Label2(5).Text = DataListTitle
         ' The list starts on page 1. Next is enabled only when there are more than 14 records.
+        ' The form is shown again for each list, so Next is reset here as well as Before.
         iPageNo = 1
         cmdBefore.Enabled = False
+        cmdNext.Enabled = False
         Call page_disp()
         If (iDataNum > 14) Then
             cmdNext.Enabled = True
