@@ -84,11 +84,13 @@ Public Class DataInputTests
         Assert.IsTrue(input.cmd収集一覧.Enabled AndAlso input.cmd重複削除.Enabled)
 
         ' Collected again with one more record, only the new punch is added: the others are already there.
-        file = PunchFile("dakoku-2611b.csv", Rec("0001", "11", "02", "083001", "173002"), Rec("0002", "11", "03", "090001"), Rec("0001", "11", "02", "083003"), Rec("0002", "11", "04", "090001"))
+        ' A punch before the day-change time (03:00) stays on its day with 24 added to the hour.
+        file = PunchFile("dakoku-2611b.csv", Rec("0001", "11", "02", "083001", "173002"), Rec("0002", "11", "03", "090001"), Rec("0001", "11", "02", "083003"), Rec("0002", "11", "04", "023001"))
         Using dialogs As New Dialogs(file), boxes As New MessageBoxes(DialogResult.OK)
             input.cmdデータ収集.PerformClick()
         End Using
         Assert.AreEqual("4,1,0,0,0,0", Counts(input))
+        Assert.AreEqual("11|04|26|30|未", TestEnv.Query("excite_tmp.mdb", "select 月, 日, 時, 分, 移行マーク from タイムカードテンプ where rowid = 5"))
     End Sub
 
     <Test>
@@ -164,8 +166,9 @@ Public Class DataInputTests
         For i As Integer = 1 To 15
             values.Add("('11','" & i.ToString("00") & "','08','30','00','F01000000001','0','01','0x0d','00','00','未','01')")
         Next
+        ' Cards 2-6 in this order.
         For Each mark As String In {"重", "01", "02", "03", "04"}
-            values.Add("('11','02','09','00','00','F0100000000" & (values.Count - 13) & "','1','02','0x0d','00','00','" & mark & "','01')")
+            values.Add("('11','02','09','00','00','F01" & (values.Count - 13).ToString("000000000") & "','1','02','0x0d','00','00','" & mark & "','01')")
         Next
         TestEnv.Query("excite_tmp.mdb", "insert into タイムカードテンプ values " & String.Join(",", values))
     End Sub
