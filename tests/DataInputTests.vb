@@ -8,21 +8,10 @@ Imports excite100.My
 <TestFixture, Apartment(Threading.ApartmentState.STA)>
 Public Class DataInputTests
 
-    Private culture As Globalization.CultureInfo
-
     <SetUp>
     Public Sub Fresh()
-        ' The program is written for a Japanese Windows: frmCal100 reads the month label's date in the ja-JP
-        ' short form (yy/MM/dd in, yyyy/MM/dd out), which the C locale of this machine does not give.
-        culture = Threading.Thread.CurrentThread.CurrentCulture
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ja-JP")
         TestEnv.FreshData()
         TestEnv.OpenMonth("2026", "11")
-    End Sub
-
-    <TearDown>
-    Public Sub RestoreCulture()
-        Threading.Thread.CurrentThread.CurrentCulture = culture
     End Sub
 
     ''' <summary>
@@ -74,7 +63,7 @@ Public Class DataInputTests
         ' Card 0001 punches in and out on 11/02 and again at 08:30 with another code (a duplicate);
         ' card 0002 punches in on 11/03.
         Dim file As String = PunchFile("dakoku-2611a.csv", Rec("0001", "11", "02", "083001", "173002"), Rec("0002", "11", "03", "090001"), Rec("0001", "11", "02", "083003"))
-        Using dialogs As New Dialogs(file), boxes As New MessageBoxes(DialogResult.OK)
+        Using dialogs As New CollectDialogs(file), boxes As New MessageBoxes(DialogResult.OK)
             input.cmdデータ収集.PerformClick()
             Assert.AreEqual({"正常終了しました。"}, boxes.Texts)
         End Using
@@ -86,7 +75,7 @@ Public Class DataInputTests
         ' Collected again with one more record, only the new punch is added: the others are already there.
         ' A punch before the day-change time (03:00) stays on its day with 24 added to the hour.
         file = PunchFile("dakoku-2611b.csv", Rec("0001", "11", "02", "083001", "173002"), Rec("0002", "11", "03", "090001"), Rec("0001", "11", "02", "083003"), Rec("0002", "11", "04", "023001"))
-        Using dialogs As New Dialogs(file), boxes As New MessageBoxes(DialogResult.OK)
+        Using dialogs As New CollectDialogs(file), boxes As New MessageBoxes(DialogResult.OK)
             input.cmdデータ収集.PerformClick()
         End Using
         Assert.AreEqual("4,1,0,0,0,0", Counts(input))
@@ -97,14 +86,14 @@ Public Class DataInputTests
     Public Sub Collect_asks_for_a_neighbour_month_and_refuses_another_name()
         Dim input As frmDataInput = OpenDataInput()
         ' The month before: asked, and Cancel imports nothing.
-        Using dialogs As New Dialogs(PunchFile("dakoku-2610.csv", Rec("0001", "10", "25", "083001"))), boxes As New MessageBoxes(DialogResult.Cancel)
+        Using dialogs As New CollectDialogs(PunchFile("dakoku-2610.csv", Rec("0001", "10", "25", "083001"))), boxes As New MessageBoxes(DialogResult.Cancel)
             input.cmdデータ収集.PerformClick()
             Assert.AreEqual({"当月のファイルではありませんがよろしいですか？"}, boxes.Texts)
         End Using
         Assert.AreEqual("0", TestEnv.Query("excite_tmp.mdb", "select count(*) from タイムカードテンプ"))
 
         ' Another name is refused and the dialog opens again; the month after is asked and imported on OK.
-        Using dialogs As New Dialogs(PunchFile("punch-2611.csv", Rec("0001", "11", "02", "083001")), PunchFile("dakoku-2612x.csv", Rec("0001", "12", "01", "083001"))),
+        Using dialogs As New CollectDialogs(PunchFile("punch-2611.csv", Rec("0001", "11", "02", "083001")), PunchFile("dakoku-2612x.csv", Rec("0001", "12", "01", "083001"))),
               boxes As New MessageBoxes(DialogResult.OK, DialogResult.OK, DialogResult.OK)
             input.cmdデータ収集.PerformClick()
             Assert.AreEqual({"処理月の打刻データではないか、ファイル名が違います。", "当月のファイルではありませんがよろしいですか？", "正常終了しました。"}, boxes.Texts)
@@ -121,7 +110,7 @@ Public Class DataInputTests
             {"(不正な文字)", {good, good.Substring(0, 77) & "'"}},
             {"(不正な時刻)", {good, Rec("0001", "11", "03", "243001")}}}
         For Each fault In faults
-            Using dialogs As New Dialogs(PunchFile("dakoku-2611.csv", fault.Value)), boxes As New MessageBoxes(DialogResult.OK)
+            Using dialogs As New CollectDialogs(PunchFile("dakoku-2611.csv", fault.Value)), boxes As New MessageBoxes(DialogResult.OK)
                 input.cmdデータ収集.PerformClick()
                 Assert.AreEqual(1, boxes.Texts.Count)
                 StringAssert.Contains(fault.Key, boxes.Texts(0))
@@ -130,7 +119,7 @@ Public Class DataInputTests
         ' A header count that differs from the records.
         Dim file As String = PunchFile("dakoku-2611.csv", good, good)
         IO.File.WriteAllLines(file, {"00003", good, good})
-        Using dialogs As New Dialogs(file), boxes As New MessageBoxes(DialogResult.OK)
+        Using dialogs As New CollectDialogs(file), boxes As New MessageBoxes(DialogResult.OK)
             input.cmdデータ収集.PerformClick()
             StringAssert.Contains("(データ件数不一致)", boxes.Texts.Single())
         End Using
@@ -145,7 +134,7 @@ Public Class DataInputTests
         ' The period of 2026/11 with closing day 20 is 10/21-11/20. Card 0003 is not in 個人.
         Dim file As String = PunchFile("dakoku-2611.csv", Rec("0001", "10", "25", "083001", "173002"), Rec("0001", "11", "25", "083001"),
                                        Rec("0003", "11", "03", "083001"), Rec("0003", "11", "26", "083001"))
-        Using dialogs As New Dialogs(file), boxes As New MessageBoxes(DialogResult.OK)
+        Using dialogs As New CollectDialogs(file), boxes As New MessageBoxes(DialogResult.OK)
             input.cmdデータ収集.PerformClick()
         End Using
         Assert.AreEqual("5,0,0,0,0,0", Counts(input))
@@ -181,7 +170,7 @@ Public Class DataInputTests
         Dim shown As New List(Of String)
         ' Each list as its title, then the rows of each page as number, date, card, in/out, terminal.
         Dim page = Function(list As frmDataList) String.Join(" ", Enumerable.Range(0, 14).Where(Function(i) list.Label8(i).Text <> "").Select(Function(i) list.Label8(i).Text & "=" & list.Label1(i).Text & "/" & list.Label6(i).Text & "/" & list.Label7(i).Text & "/" & list.Label4(i).Text & "/" & list.Label5(i).Text))
-        Using dialogs As New Dialogs()
+        Using dialogs As New CollectDialogs()
             dialogs.List = Sub(list)
                                shown.Add(list.Label2(5).Text & ": " & page(list))
                                If list.cmdNext.Enabled Then
@@ -245,7 +234,7 @@ End Class
 ''' Answers the modal dialogs of データ収集: 設定 on frmDeviceSelect, and each open-file dialog with the next
 ''' of the given paths (Nothing cancels it). A file dialog beyond the given paths raises UnexpectedMessage.
 ''' </summary>
-Friend Class Dialogs
+Friend Class CollectDialogs
     Implements IDisposable
 
     Private ReadOnly files As Queue(Of String)
