@@ -1,6 +1,10 @@
 Partial Class frmCal100
 #Region "Windows フォーム デザイナにより生成されたコード "
 	Inherits System.Windows.Forms.Form
+	<System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
+		MyBase.New()
+		InitializeComponent()
+	End Sub
 
     Public WithEvents _Label2_8 As System.Windows.Forms.Label
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
