@@ -8,8 +8,12 @@ export MONO_IOMAP=all
 # The program is written for Japanese regional settings (dates such as "yy/MM/01" are read in them).
 export LANG=ja_JP.UTF-8
 export FONTCONFIG_FILE="$PWD/src/fonts.conf"
-if [ -n "$DISPLAY" ]; then
-  mono "$RUNNER" tests/bin/Debug/net48/tests.dll --work=tests/bin --noresult "$@"
-else
-  xvfb-run -a mono "$RUNNER" tests/bin/Debug/net48/tests.dll --work=tests/bin --noresult "$@"
-fi
+X=""
+[ -n "$DISPLAY" ] || X="xvfb-run -a"
+set +e
+$X mono "$RUNNER" tests/bin/Debug/net48/tests.dll --work=tests/bin --noresult "$@" > tests/bin/console.txt 2>&1
+rc=$?
+cat tests/bin/console.txt
+# The summary as a plain line: "N passed, N failed, N skipped".
+sed -n 's/^ *Test Count: [0-9]*, Passed: \([0-9]*\), Failed: \([0-9]*\),.* Skipped: \([0-9]*\).*/\1 passed, \2 failed, \3 skipped/p' tests/bin/console.txt
+exit $rc
