@@ -23,6 +23,8 @@ Public Class TestEnv
         GetType(ApplicationServices.ApplicationBase).GetField("m_AssemblyInfo", BindingFlags.NonPublic Or BindingFlags.Instance) _
             .SetValue(excite100.My.MyProject.Application, New ApplicationServices.AssemblyInfo(GetType(excite100.frmStartUp).Assembly))
         Environment.CurrentDirectory = AppDir
+        ' Mono's file dialogs start from the folder and names kept in this file by earlier runs, which may be gone.
+        File.Delete(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), ".mono", "mwf_config"))
     End Sub
 
     ''' <summary>New databases as the build makes them, no saved settings and no user password.</summary>
