@@ -28,7 +28,7 @@ Public Class MonthTests
 
     <Test>
     Public Sub Start_refuses_a_wrong_password_and_clears_the_box()
-        Dim start As frmStartUp = StartScreen("2026", "11", "1234")
+        Dim start As frmStartUp = TestEnv.StartScreen("2026", "11", "1234")
         Using boxes As New MessageBoxes(DialogResult.OK)
             TestEnv.Click(start.cmdStart)
             Assert.AreEqual({"正しいパスワードを入力してください。"}, boxes.Texts)
@@ -50,7 +50,7 @@ Public Class MonthTests
     <Test>
     Public Sub Start_asks_before_going_seven_months_back()
         TestEnv.Query("excite.mdb", "update 起動 set 起動年 = '2026', 起動月 = '08'")
-        Dim start As frmStartUp = StartScreen("2026", "01", "977210")
+        Dim start As frmStartUp = TestEnv.StartScreen("2026", "01", "977210")
         Using boxes As New MessageBoxes(DialogResult.No)
             TestEnv.Click(start.cmdStart)
             Assert.AreEqual({"処理月が７ヶ月以上戻されます。よろしいですか？"}, boxes.Texts)
@@ -210,7 +210,7 @@ Public Class MonthTests
         change.cmdOk.PerformClick()
         Assert.IsFalse(change.Visible)
 
-        Dim start As frmStartUp = StartScreen("2026", "11", "abcd1")
+        Dim start As frmStartUp = TestEnv.StartScreen("2026", "11", "abcd1")
         TestEnv.Click(start.cmdStart)
         Assert.IsTrue(MyProject.Forms.MDIForm1.Visible)
     End Sub
@@ -297,22 +297,6 @@ Public Class MonthTests
         MyProject.Forms.MDIForm1.KeyEnd.PerformClick()
         Assert.Fail("終了 did not end the program")
     End Sub
-
-    ''' <summary>The start screen as it stands after its Load, behind the serial check (see TestEnv.OpenMonth).</summary>
-    Private Shared Function StartScreen(year As String, month As String, password As String) As frmStartUp
-        EX_FILE.SerialNo_Check("12A3456789")
-        EX_FILE.KisyuInfo.機種タイプ = 2
-        EX_FILE.Passwd_Read()
-        EX_FILE.UrlInfo_Read()
-        DB_FILE.dbsmMst = UpgradeSupport.DAODBEngine_definst.OpenDatabase(MyProject.Application.Info.DirectoryPath & "\data\excite.mdb")
-        DB_FILE.起動_TBL_Read()
-        Dim start As New frmStartUp()
-        start.cboYear.Items.Add(year)
-        start.cboYear.Text = year
-        start.cboMonth.Text = month
-        start.txtPwd.Text = password
-        Return start
-    End Function
 
     <DllImport("libc")>
     Private Shared Function dup(fd As Integer) As Integer

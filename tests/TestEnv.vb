@@ -52,10 +52,10 @@ Public Class TestEnv
     End Sub
 
     ''' <summary>
-    ''' Opens a month as the start screen does behind its serial check: what frmStartUp_Load reads after the
-    ''' check, then 開始 with the given year, month and password. Returns the start screen (never shown).
+    ''' The start screen as it stands behind its serial check: what frmStartUp_Load reads after the check, and the
+    ''' year, month and password filled in (the form is never shown).
     ''' </summary>
-    Public Shared Function OpenMonth(year As String, month As String, Optional password As String = "977210") As Form
+    Public Shared Function StartScreen(year As String, month As String, password As String) As Form
         ' The model as SerialNo_Check leaves it when a serial matches its table (type 2, the stock icon and image).
         excite100.EX_FILE.SerialNo_Check("12A3456789")
         excite100.EX_FILE.KisyuInfo.機種タイプ = 2
@@ -68,6 +68,12 @@ Public Class TestEnv
         start.cboYear.Text = year
         start.cboMonth.Text = month
         start.txtPwd.Text = password
+        Return start
+    End Function
+
+    '''<summary>Opens a month: the start screen behind its check, then 開始.</summary>
+    Public Shared Function OpenMonth(year As String, month As String, Optional password As String = "977210") As Form
+        Dim start As Object = StartScreen(year, month, password)
         Using New MessageBoxes()
             Click(start.cmdStart)
         End Using
