@@ -241,6 +241,8 @@ Public Class PrintTests
     ''' the job leaves in ~/PDF.
     ''' </summary>
     Private Shared Function PrintedText(print As Action, Optional queue As String = "PDF") As String
+        ' cups-pdf makes ~/PDF only with its first job.
+        Directory.CreateDirectory(PdfDir)
         Dim before As New HashSet(Of String)(Directory.GetFiles(PdfDir))
         Using dialog As New PrintDialogAnswer(queue)
             print()
