@@ -13,7 +13,6 @@ Partial Friend Class frmFileOut
 	'****************************************************************************
 	Private Sub Write_Nippo_TXT(ByRef Hiduke As Date)
 		
-		Dim 勤務_回数 As Short
 		Dim 入1 As String
 		Dim 退1 As String
 		Dim 入2 As String
