@@ -243,7 +243,9 @@ Public Class PrintTests
     Private Shared Function PrintedText(print As Action, Optional queue As String = "PDF") As String
         ' cups-pdf makes ~/PDF only with its first job.
         Directory.CreateDirectory(PdfDir)
-        Dim before As New HashSet(Of String)(Directory.GetFiles(PdfDir))
+        ' A job number that CUPS hands out again (after its spool was reset) rewrites a file that is
+        ' already there, so a file counts as new when its name or its write time is.
+        Dim before As New HashSet(Of String)(Directory.GetFiles(PdfDir).Select(AddressOf Stamp))
         Using dialog As New PrintDialogAnswer(queue)
             print()
             Assert.AreEqual(1, dialog.Shown, "the print dialog")
@@ -253,7 +255,7 @@ Public Class PrintTests
         waited.Start()
         Do
             Threading.Thread.Sleep(200)
-            pdf = Directory.GetFiles(PdfDir).FirstOrDefault(Function(f) Not before.Contains(f))
+            pdf = Directory.GetFiles(PdfDir).FirstOrDefault(Function(f) Not before.Contains(Stamp(f)))
             If pdf IsNot Nothing AndAlso Complete(pdf) Then Exit Do
             If waited.ElapsedMilliseconds > 30000 Then Assert.Fail("no PDF came out of the queue")
         Loop
@@ -265,6 +267,10 @@ Public Class PrintTests
         ' pdftotext puts spaces where it sees gaps between runs of glyphs, and the runs change with the
         ' fallback fonts (Latin and Japanese come from different ones), so the spaces are taken out.
         Return Regex.Replace(text, "[ 　]+", "")
+    End Function
+
+    Private Shared Function Stamp(file As String) As String
+        Return file & "|" & IO.File.GetLastWriteTimeUtc(file).Ticks
     End Function
 
     ''' <summary>cups-pdf writes the file while it converts: it is complete once it ends with the PDF trailer.</summary>
