@@ -10,8 +10,10 @@ export LANG=ja_JP.UTF-8
 export FONTCONFIG_FILE="$PWD/src/fonts.conf"
 X=""
 [ -n "$DISPLAY" ] || X="xvfb-run -a"
+# In the runner's own process: under Mono the separate test agent can close its connection while
+# the runner stops it after the last test, which fails a run whose tests all passed.
 set +e
-$X mono "$RUNNER" tests/bin/Debug/net48/tests.dll --work=tests/bin --noresult "$@" > tests/bin/console.txt 2>&1
+$X mono "$RUNNER" tests/bin/Debug/net48/tests.dll --inprocess --work=tests/bin --noresult "$@" > tests/bin/console.txt 2>&1
 rc=$?
 cat tests/bin/console.txt
 # The summary as a plain line: "N passed, N failed, N skipped".
