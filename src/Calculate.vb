@@ -132,6 +132,11 @@ Module Calculate
 			処理開始日 = DateValue(前月年 & "/" & 前月月 & "/" & Str(DB_FILE.締め日 + 1))
 			処理終了日 = DateValue(処理年 & "/" & VB6.Format(処理月, "00") & "/" & Str(DB_FILE.締め日))
 		Else
+			If DB_FILE.締め日 <> 31 Then
+				前月年 = 処理年
+				前月月 = 処理月
+				月日数 = DB_FILE.締め日
+			End If
 			処理開始日 = DateValue(前月年 & "/" & 前月月 & "/01")
 			処理終了日 = DateValue(処理年 & "/" & VB6.Format(処理月, "00") & "/" & Str(月日数))
 		End If
@@ -207,6 +212,11 @@ Module Calculate
 		Else
 			' In the whole-month case slot 0 stays empty and day N sits in slot N, so slots past
 			' the month's last day are empty.
+			If DB_FILE.締め日 <> 31 Then
+				前月年 = 処理年
+				前月月 = 処理月
+				前月日数 = DB_FILE.締め日
+			End If
 			l = 1
 			s_mon = 1
 
@@ -737,6 +747,11 @@ ERROR_CODE:
 			処理終了日 = DateValue(CStr(処理年) & "/" & CStr(処理月) & "/" & Str(DB_FILE.締め日))
 		Else
 			' Unlike the card layout, day 1 is in slot 0 here.
+			If DB_FILE.締め日 <> 31 Then
+				前月年 = 処理年
+				前月月 = 処理月
+				前月日数 = DB_FILE.締め日
+			End If
 			l = 1
 			s_mon = 1
 
@@ -1413,7 +1428,7 @@ ERROR_CODE:
 			Call Calc勤務時間(休日指定, CShort(DB_FILE.個人(i).区分), i)
 		Next 
 		For 打刻Pos = i To DB_FILE.名寄せ対象個人数 + DB_FILE.対象個人数 - 1
-			Call Calc勤務時間(休日指定, CShort(DB_FILE.名寄せ個人(i - DB_FILE.対象個人数).区分), i - DB_FILE.対象個人数)
+			Call Calc勤務時間(休日指定, CShort(DB_FILE.名寄せ個人(打刻Pos - DB_FILE.対象個人数).区分), 打刻Pos)
 
 		Next 
 	End Sub
