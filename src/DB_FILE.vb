@@ -51,7 +51,7 @@ Module DB_FILE
     Public recDev As DAO.Recordset '端末情報レコードセット
 
     ''' <summary>
-    ''' The loops below use indexes 0 to 299 for 個人 and 名寄せ個人. Reading more than 301 rows raises an
+    ''' The loops below use indexes 0 to 300 for 個人 and reset 0 to 299 for 名寄せ個人. Reading more than 301 rows raises an
     ''' out-of-range error, which the read handler turns into a return of 0 and a message.
     ''' </summary>
     Public 個人(300) As 個人_TBL             '個人マスタテーブル
@@ -64,7 +64,7 @@ Module DB_FILE
     Public タイムカード(10000) As タイムカード_TBL    'タイムカードテーブル
     Public タイムカードテンプ(10000) As タイムカードテンプ_TBL 'タイムカードテーブル
     ''' <summary>
-    ''' Eleven entries, 0 to 10. 端末_TBL_Read resets only 0 to 9, and more than 11 terminal rows
+    ''' Eleven entries, 0 to 10. 端末_TBL_Read resets all of them, and more than 11 terminal rows
     ''' raise an out-of-range error.
     ''' </summary>
     Public 端末(10) As 端末_TBL             '端末情報テーブル
@@ -657,7 +657,7 @@ Err_Renamed:
 
         '初期設定
 
-        For cnt = 0 To 299
+        For cnt = 0 To 300
             個人(cnt).社員番号 = ""
             個人(cnt).氏名 = ""
             個人(cnt).機器 = "Calcolo100"
@@ -745,7 +745,7 @@ Err_Renamed:
         dbsmMon.Execute(mySQL)
         dbsmMst.Execute(mySQL)
 
-        For cnt = 0 To 299
+        For cnt = 0 To 300
 
             ' A blank 社員番号 marks an unused slot. NO still comes from the position, so gaps show:
             ' slot 6 is written as '07' even when slot 5 is empty.
@@ -1060,7 +1060,7 @@ Err_Renamed:
 
         '初期設定
 
-        For cnt = 0 To 9
+        For cnt = 0 To 10
 
             端末(cnt).端末番号 = ""
             端末(cnt).端末名称 = ""
