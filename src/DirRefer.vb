@@ -35,6 +35,7 @@ Module DirRefer
     Public Const BIF_RETURNONLYFSDIRS As Integer = 1
 
     Public Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hWnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As IntPtr, ByRef lParam As Object) As Integer
+    Private Declare Function SendMessagePtr Lib "user32" Alias "SendMessageA" (ByVal hWnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As IntPtr, ByVal lParam As IntPtr) As Integer
     Public Const BFFM_INITIALIZED As Short = 1
     Public Const WM_USER As Integer = &H400
     ''' <summary>
@@ -113,7 +114,7 @@ Module DirRefer
         ' wParam 1 tells the dialog that lpData is a path string rather than an ID list.
         If uMsg = BFFM_INITIALIZED Then
             Dim lgRet As Integer
-            lgRet = SendMessage(hWnd, BFFM_SETSELECTIONA, 1, lpData)
+            lgRet = SendMessagePtr(hWnd, BFFM_SETSELECTIONA, 1, lpData)
         End If
     End Function
 
