@@ -101,9 +101,9 @@ Module EX_FILE
 
         FileOpen(fno, fFileName, OpenMode.Input, OpenAccess.Read)
         FileStat = 1
-        ' Only the first non-blank field is used, and anything after it is ignored.
+        ' Only the first non-blank line is used, and anything after it is ignored.
         While Not EOF(fno)
-            Input(fno, DataIn)
+            DataIn = LineInput(fno)
             If Trim(DataIn) <> "" Then Exit While
         End While
         FileClose(fno)
