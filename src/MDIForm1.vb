@@ -206,9 +206,8 @@ Friend Class MDIForm1
 		CommonDialog1Open.Title = "通信ログファイル選択"
 		CommonDialog1Open.InitialDirectory = My.Application.Info.DirectoryPath & "\data\"
  
-        ' If the dialog is cancelled, FileName stays empty. The FileCopy below then raises an
-        ' error, and ErrHelp ends the sub with no message.
-        CommonDialog1Open.ShowDialog()
+        ' If the dialog is cancelled, the sub ends here with no message.
+        If CommonDialog1Open.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
 		FName = Me.CommonDialog1Open.FileName
 		sFName = Mid(FName, InStrRev(FName, "\") + 1, Len(FName))
 		' The title must match what Notepad shows for the .tmp copy opened below. FormClosing
@@ -225,6 +224,7 @@ Friend Class MDIForm1
 
 ErrHelp:
 		
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation, "通信ログ表示")
 	End Sub
 	Public Sub mnuErrLog_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuErrLog.Click
         Dim FName As String
@@ -242,7 +242,7 @@ ErrHelp:
 		CommonDialog1Open.Title = "エラーログファイル選択"
 		CommonDialog1Open.InitialDirectory = My.Application.Info.DirectoryPath & "\data\"
 		
-        CommonDialog1Open.ShowDialog()
+        If CommonDialog1Open.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
 		FName = Me.CommonDialog1Open.FileName
         sFName = Mid(FName, InStrRev(FName, "\") + 1, Len(FName))
         If EX_FILE.FindWindow("Notepad", sFName & ".tmp - メモ帳") <> 0 Then
@@ -255,6 +255,7 @@ ErrHelp:
 
 ErrHelp:
 		
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation, "エラーログ表示")
 	End Sub
 	Public Sub mnuDeviceSet_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuDeviceSet.Click
         If button_datacheck(0) <> 0 Then Exit Sub
