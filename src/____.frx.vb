@@ -108,7 +108,11 @@ Partial Friend Class frmKojinEdit
     Private Sub 打刻カード_計算表示()
         Dim idx, Ret As Short
         ' CShort throws if 区分 is not numeric.
-        Ret = CShort(DB_FILE.個人(KojinPos).区分)
+        If KojinPos < 対象個人数 Then
+            Ret = CShort(DB_FILE.個人(KojinPos).区分)
+        Else
+            Ret = CShort(名寄せ個人(KojinPos - 対象個人数).区分)
+        End If
         Call 打刻カード_計算(Ret)
         For idx = 0 To 31
             If 打刻日付(idx).年 Then
@@ -320,7 +324,7 @@ Partial Friend Class frmKojinEdit
                                     DB_FILE.dbsmMon.Execute(mySQL)
                                 End If
                             Else
-                                mySQL = " delete * from 名寄せタイムカード where 月 = '" & VB6.Format(打刻日付(d).月, "00") & "' AND 日 = '" & VB6.Format(打刻日付(d).日, "00") & "' AND IDコード = '" & Replace(個人(KojinPos).ＩＤ, "'", "''") & "';"
+                                mySQL = " delete * from 名寄せタイムカード where 月 = '" & VB6.Format(打刻日付(d).月, "00") & "' AND 日 = '" & VB6.Format(打刻日付(d).日, "00") & "' AND IDコード = '" & Replace(名寄せ個人(KojinPos - 対象個人数).ＩＤ, "'", "''") & "';"
                                 DB_FILE.dbsmMon.Execute(mySQL)
 
                                 '入１のデータがあればタイムカードに追加
@@ -328,7 +332,7 @@ Partial Friend Class frmKojinEdit
                                     dataStr = 打刻(d).入1打刻データ
 
                                     mySQL = " INSERT INTO 名寄せタイムカード (月,日,時,分,秒,IDコード,入退,異例コード,CR) " & _
-                                        "VALUES ('" & VB6.Format(打刻日付(d).月, "00") & "' ,'" & VB6.Format(打刻日付(d).日, "00") & "' ,'" & Replace(Mid(dataStr, 1, 2), "'", "''") & "' ,'" & Replace(Mid(dataStr, 4, 2), "'", "''") & "' ,'0','" & Replace(名寄せ個人(名寄せ対象個人数 - 1).ＩＤ, "'", "''") & "' ,'0' ,'00' ,'0');"
+                                        "VALUES ('" & VB6.Format(打刻日付(d).月, "00") & "' ,'" & VB6.Format(打刻日付(d).日, "00") & "' ,'" & Replace(Mid(dataStr, 1, 2), "'", "''") & "' ,'" & Replace(Mid(dataStr, 4, 2), "'", "''") & "' ,'0','" & Replace(名寄せ個人(KojinPos - 対象個人数).ＩＤ, "'", "''") & "' ,'0' ,'00' ,'0');"
                                     DB_FILE.dbsmMon.Execute(mySQL)
                                 End If
 
@@ -337,7 +341,7 @@ Partial Friend Class frmKojinEdit
                                     dataStr = 打刻(d).退1打刻データ
 
                                     mySQL = " INSERT INTO 名寄せタイムカード (月,日,時,分,秒,IDコード,入退,異例コード,CR) " & _
-                                        "VALUES ('" & VB6.Format(打刻日付(d).月, "00") & "' ,'" & VB6.Format(打刻日付(d).日, "00") & "' ,'" & Replace(Mid(dataStr, 1, 2), "'", "''") & "' ,'" & Replace(Mid(dataStr, 4, 2), "'", "''") & "' ,'0','" & Replace(名寄せ個人(名寄せ対象個人数 - 1).ＩＤ, "'", "''") & "' ,'1' ,'00' ,'0');"
+                                        "VALUES ('" & VB6.Format(打刻日付(d).月, "00") & "' ,'" & VB6.Format(打刻日付(d).日, "00") & "' ,'" & Replace(Mid(dataStr, 1, 2), "'", "''") & "' ,'" & Replace(Mid(dataStr, 4, 2), "'", "''") & "' ,'0','" & Replace(名寄せ個人(KojinPos - 対象個人数).ＩＤ, "'", "''") & "' ,'1' ,'00' ,'0');"
                                     DB_FILE.dbsmMon.Execute(mySQL)
                                 End If
 
@@ -346,7 +350,7 @@ Partial Friend Class frmKojinEdit
                                     dataStr = 打刻(d).入2打刻データ
 
                                     mySQL = " INSERT INTO 名寄せタイムカード (月,日,時,分,秒,IDコード,入退,異例コード,CR) " & _
-                                        "VALUES ('" & VB6.Format(打刻日付(d).月, "00") & "' ,'" & VB6.Format(打刻日付(d).日, "00") & "' ,'" & Replace(Mid(dataStr, 1, 2), "'", "''") & "' ,'" & Replace(Mid(dataStr, 4, 2), "'", "''") & "' ,'0','" & Replace(名寄せ個人(名寄せ対象個人数 - 1).ＩＤ, "'", "''") & "' ,'0' ,'04' ,'0');"
+                                        "VALUES ('" & VB6.Format(打刻日付(d).月, "00") & "' ,'" & VB6.Format(打刻日付(d).日, "00") & "' ,'" & Replace(Mid(dataStr, 1, 2), "'", "''") & "' ,'" & Replace(Mid(dataStr, 4, 2), "'", "''") & "' ,'0','" & Replace(名寄せ個人(KojinPos - 対象個人数).ＩＤ, "'", "''") & "' ,'0' ,'04' ,'0');"
                                     DB_FILE.dbsmMon.Execute(mySQL)
                                 End If
 
@@ -355,7 +359,7 @@ Partial Friend Class frmKojinEdit
                                     dataStr = 打刻(d).退2打刻データ
 
                                     mySQL = " INSERT INTO 名寄せタイムカード (月,日,時,分,秒,IDコード,入退,異例コード,CR) " & _
-                                        "VALUES ('" & VB6.Format(打刻日付(d).月, "00") & "' ,'" & VB6.Format(打刻日付(d).日, "00") & "' ,'" & Replace(Mid(dataStr, 1, 2), "'", "''") & "' ,'" & Replace(Mid(dataStr, 4, 2), "'", "''") & "' ,'0','" & Replace(名寄せ個人(名寄せ対象個人数 - 1).ＩＤ, "'", "''") & "' ,'1' ,'00' ,'0');"
+                                        "VALUES ('" & VB6.Format(打刻日付(d).月, "00") & "' ,'" & VB6.Format(打刻日付(d).日, "00") & "' ,'" & Replace(Mid(dataStr, 1, 2), "'", "''") & "' ,'" & Replace(Mid(dataStr, 4, 2), "'", "''") & "' ,'0','" & Replace(名寄せ個人(KojinPos - 対象個人数).ＩＤ, "'", "''") & "' ,'1' ,'00' ,'0');"
                                     DB_FILE.dbsmMon.Execute(mySQL)
                                 End If
                             End If
