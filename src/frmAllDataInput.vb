@@ -132,6 +132,10 @@ Friend Class frmAllDataInput
         Exit Sub
 
 Err_Renamed:
+        CalcoloCom.ComInputFlag = 0
+        CalcoloCom.CalcoloCmd_GetUnTxCnt(0) = "GTNC"
+        CalcoloCom.CalcoloCmd_GetUnTxData(0) = "GTND"
+        Me.Cursor = System.Windows.Forms.Cursors.Default
         MsgBox("ドライバが使用できません。" & " (" & Err.Number & ")")
         Exit Sub
 
@@ -185,6 +189,7 @@ Err_Renamed:
         Exit Sub
 
 ErrHandler:
+        Me.Cursor = System.Windows.Forms.Cursors.Default
         MsgBox("ファイル出力に失敗しました。" & " (" & Err.Number & ")")
         Exit Sub
 
@@ -413,7 +418,7 @@ ErrHandler:
 
         起動.書き出しpath = int_Dir_Name
         ' The chosen folder is saved so the next export starts there.
-        mySQL = " update 起動 set 書き出しpath =  '" & 起動.書き出しpath & "' "
+        mySQL = " update 起動 set 書き出しpath =  '" & Replace(起動.書き出しpath, "'", "''") & "' "
         dbsmMst.Execute(mySQL)
 
         ' The extension test is case-sensitive. Any other extension leaves 出力ファイル.Time unchanged.
@@ -447,6 +452,7 @@ ErrHandler:
         Dim i As Short
         Dim tmp_cnt As Short
         Dim tmp_data As Short
+        Dim rec_open As Boolean
         'エラー処理
         On Error GoTo ErrHandler
 
@@ -456,6 +462,7 @@ ErrHandler:
         Else
             recTmp = dbsmTmp.OpenRecordset("SELECT * FROM タイムカードテンプ where (移行マーク = '全') order by 月,日,時,分,秒;")
         End If
+        rec_open = True
 
         'レコードがある？
         If recTmp.RecordCount > 0 Then
@@ -485,6 +492,7 @@ ErrHandler:
         End If
 
         recTmp.Close() ' "レコードセットクローズ
+        rec_open = False
 
         'CSVファイルを一旦ダンプする
         'フィールド名書き込み
@@ -526,9 +534,11 @@ ErrHandler:
 
         Exit Sub
 ErrHandler:
+        If rec_open Then recTmp.Close()
         FileClose(F_No)
         'エラー処理
         MsgBox("ファイルを書き込めませんでした。" & vbCrLf & "Error=" & CInt(Err.Number) & vbCrLf & Err.Description, MsgBoxStyle.Exclamation, "全打刻ファイル出力エラー")
+        Err.Raise(Err.Number, , Err.Description)
 
         Exit Sub
 
