@@ -242,6 +242,8 @@ TryAgein:
             ' + 900 + 101 gives 10001 and is refused before any insert.
             If (CInt(frmDataInput.lbl収集数.Text) + CInt(frmDataInput.lbl未処理数.Text) + Cal100_AllTimeCnt) > 10000 Then
                 ComErrFlag = 2304
+                stm.Close()
+                stm2.Close()
                 Me.Close()
                 Exit Sub
             End If
@@ -463,8 +465,8 @@ cal100_err:
        & "ファイルが壊れている可能性があります。(不明なエラー)" _
        & " (" & Err.Number & ")", MsgBoxStyle.Exclamation)
 
-        stm.Close()
-        stm2.Close()
+        If stm IsNot Nothing Then stm.Close()
+        If stm2 IsNot Nothing Then stm2.Close()
         DakokuFileErr = -1 ' terminate program
         Exit Sub
     End Sub
