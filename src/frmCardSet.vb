@@ -181,6 +181,7 @@ Next_i:
 
         opt = Me.CardSet_Save(True)
         If opt = -1 Then
+            Exit Sub
         End If
 
         ChangeFlag = False
