@@ -101,8 +101,8 @@ Friend Class frmDataInput
 
         ' Duplicate marking works only on rows still marked '未'. Each row is compared with the row
         ' just before it in recordset order, so identical punches are caught only when they sit
-        ' next to each other. The query has no ORDER BY.
-        recTmp = dbsmTmp.OpenRecordset("SELECT * FROM タイムカードテンプ where (移行マーク = '未');  ")
+        ' next to each other. The query sorts on the six compared columns to keep them together.
+        recTmp = dbsmTmp.OpenRecordset("SELECT * FROM タイムカードテンプ where (移行マーク = '未') order by 月, 日, 時, 分, 秒, IDコード;  ")
         ' DAO counts only the rows visited so far, so MoveLast is needed before RecordCount is
         ' read. MoveLast on an empty recordset raises an error, hence the guard.
         If recTmp.RecordCount > 0 Then recTmp.MoveLast()
@@ -170,6 +170,8 @@ Friend Class frmDataInput
 ' Every error in this routine, not only driver errors, ends here with Err.Number shown.
 Error_Renamed:
         MsgBox("ドライバが使用できません。" & " (" & Err.Number & ")")
+        Me.Cursor = System.Windows.Forms.Cursors.Default
+        CloseRecordset(recTmp)
 
     End Sub
 
@@ -205,6 +207,16 @@ Error_Renamed:
         Return Replace(value, "'", "''")
     End Function
 
+    ''' <summary>
+    ''' Closes a recordset if it is still open.
+    ''' </summary>
+    Private Sub CloseRecordset(ByVal rs As DAO.Recordset)
+        Try
+            If rs IsNot Nothing Then rs.Close()
+        Catch
+        End Try
+    End Sub
+
     Private Sub cmdデータ処理_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdデータ処理.Click
         Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
 
@@ -214,6 +226,8 @@ Error_Renamed:
         Dim rec As Integer
         Dim y As Short
         Dim rst個人 As DAO.Recordset
+        Dim rstMon As DAO.Recordset
+        Dim rst月Temp As DAO.Recordset
 
         y = 0
 
@@ -263,9 +277,7 @@ Error_Renamed:
             recTmp.MoveLast()
             recTmp.MoveFirst()
 
-            Dim rstMon As DAO.Recordset
 
-            rstMon = dbsmMon.OpenRecordset("タイムカード")
             For rec = 0 To recTmp.RecordCount - 1
                 タイムカード(y).月 = recTmp.Fields(0).Value
                 タイムカード(y).日 = recTmp.Fields(1).Value
@@ -291,7 +303,6 @@ Error_Renamed:
                     "' and 異例コード = '" & SqlStr(New String(タイムカード(y).異例コード)) & "');")
                 End With
 
-                Dim rst月Temp As DAO.Recordset
                 With dbsmMon
                     rst月Temp = .OpenRecordset("SELECT * FROM タイムカードテンプ where (月 = '" & SqlStr(New String(タイムカード(y).月)) & _
                     "' and 日 = '" & SqlStr(New String(タイムカード(y).日)) & "' and 時 = '" & SqlStr(New String(タイムカード(y).時)) & _
@@ -375,9 +386,9 @@ Error_Renamed:
             If recTmp.RecordCount > 0 Then
                 recTmp.MoveLast()
                 recTmp.MoveFirst()
-                recTmp.Close()
                 MsgBox("年度が違うデータがありました。" & vbCr, MsgBoxStyle.Exclamation)
             End If
+            recTmp.Close()
 
         End If
         Exit Sub
@@ -386,6 +397,11 @@ Error_Renamed:
         If Err.Number <> 0 Then
             MsgBox("エラー番号" & Err.Number & vbCr & Err.Description, MsgBoxStyle.Exclamation)
         End If
+        Me.Cursor = System.Windows.Forms.Cursors.Default
+        CloseRecordset(rstMon)
+        CloseRecordset(rst月Temp)
+        CloseRecordset(rst個人)
+        CloseRecordset(recTmp)
     End Sub
 
     Private Sub cmd未処理一覧_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmd未処理一覧.Click
