@@ -27,6 +27,7 @@ Partial Friend Class frmDataList
         Dim i As Short
         Dim intCount As Integer
         Dim bMF_Flg As Boolean = False
+        Dim bDev_Flg As Boolean = False
 
         On Error GoTo L0
 
@@ -96,9 +97,11 @@ Partial Friend Class frmDataList
             ' Single quotes are doubled so the terminal number stays inside the SQL string
             ' literal.
             DB_FILE.recDev = dbsmDev.OpenRecordset("SELECT * FROM 端末 where (端末番号 = '" & Replace(New String(DB_FILE.タイムカード(intCount).端末番号), "'", "''") & "') ")
+            bDev_Flg = True
             ' The terminal name is the second column of the first matching 端末 row.
             DB_FILE.タイムカード(intCount).端末名称 = CStr(DB_FILE.recDev.Fields(1).Value)
             DB_FILE.recDev.Close()
+            bDev_Flg = False
             recTmp.MoveNext() ''レコードを順に移動
         Next
 
@@ -128,6 +131,9 @@ Partial Friend Class frmDataList
 ' Any error ends loading without a message. Whatever was copied and shown up to that point stays
 ' as it is.
 L0:
+        If (bDev_Flg = True) Then
+            DB_FILE.recDev.Close()
+        End If
         If (bMF_Flg = True) Then
             recTmp.Close()
         End If
