@@ -132,12 +132,12 @@ Partial Friend Class frmFileOut
 
                             For iKojin = 0 To 対象個人数 - 1
                                 work_k = iKojin
-                                ' Only a lowercase ".csv" or ".txt" ending chooses a writer. With
+                                ' Only a ".csv" or ".txt" ending, in any case, chooses a writer. With
                                 ' any other ending the file is still created, left empty, and the
                                 ' success message is shown.
-                                If VB.Right(CommonDialog1Save.FileName, 4) = ".csv" Then
+                                If LCase(VB.Right(CommonDialog1Save.FileName, 4)) = ".csv" Then
                                     Write_Kojin_CSV(work_k)
-                                ElseIf VB.Right(CommonDialog1Save.FileName, 4) = ".txt" Then
+                                ElseIf LCase(VB.Right(CommonDialog1Save.FileName, 4)) = ".txt" Then
                                     Write_Kojin_TXT(work_k)
                                 End If
                             Next iKojin
@@ -157,9 +157,9 @@ Partial Friend Class frmFileOut
                                 Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
                                 F_No = FreeFile()
                                 FileOpen(F_No, CommonDialog1Save.FileName, OpenMode.Output)
-                                If VB.Right(CommonDialog1Save.FileName, 4) = ".csv" Then
+                                If LCase(VB.Right(CommonDialog1Save.FileName, 4)) = ".csv" Then
                                     Write_Kojin_CSV(work_k)
-                                ElseIf VB.Right(CommonDialog1Save.FileName, 4) = ".txt" Then
+                                ElseIf LCase(VB.Right(CommonDialog1Save.FileName, 4)) = ".txt" Then
                                     Write_Kojin_TXT(work_k)
                                 End If
                                 FileClose(F_No)
@@ -181,9 +181,9 @@ Partial Friend Class frmFileOut
                                     ' because both combos were filled in the same order.
                                     For iKojin = cbo範囲社員(0).SelectedIndex To cbo範囲社員(1).SelectedIndex
                                         work_k = iKojin
-                                        If VB.Right(CommonDialog1Save.FileName, 4) = ".csv" Then
+                                        If LCase(VB.Right(CommonDialog1Save.FileName, 4)) = ".csv" Then
                                             Write_Kojin_CSV(work_k)
-                                        ElseIf VB.Right(CommonDialog1Save.FileName, 4) = ".txt" Then
+                                        ElseIf LCase(VB.Right(CommonDialog1Save.FileName, 4)) = ".txt" Then
                                             Write_Kojin_TXT(work_k)
                                         End If
                                     Next iKojin
@@ -215,9 +215,9 @@ Partial Friend Class frmFileOut
                                         If lst任意社員.GetItemChecked(cInt(j)) Then
                                             ' The checked-list position doubles as the 個人 index.
                                             work_k = j
-                                            If VB.Right(CommonDialog1Save.FileName, 4) = ".csv" Then
+                                            If LCase(VB.Right(CommonDialog1Save.FileName, 4)) = ".csv" Then
                                                 Write_Kojin_CSV(work_k)
-                                            ElseIf VB.Right(CommonDialog1Save.FileName, 4) = ".txt" Then
+                                            ElseIf LCase(VB.Right(CommonDialog1Save.FileName, 4)) = ".txt" Then
                                                 Write_Kojin_TXT(work_k)
                                             End If
                                         End If
@@ -247,9 +247,9 @@ Partial Friend Class frmFileOut
                                 ' month for a 31-day month.
                                 Work_Date = System.Date.FromOADate(処理開始日.ToOADate + iKojin)
                                 If Work_Date <= 処理終了日 Then
-                                    If VB.Right(CommonDialog1Save.FileName, 4) = ".csv" Then
+                                    If LCase(VB.Right(CommonDialog1Save.FileName, 4)) = ".csv" Then
                                         Write_Nippo_CSV(Work_Date)
-                                    ElseIf VB.Right(CommonDialog1Save.FileName, 4) = ".txt" Then
+                                    ElseIf LCase(VB.Right(CommonDialog1Save.FileName, 4)) = ".txt" Then
                                         Write_Nippo_TXT(Work_Date)
                                     End If
                                 End If
@@ -266,9 +266,9 @@ Partial Friend Class frmFileOut
                             ' This parses the "yyyy年 mm月 dd日" text that the load routine put into
                             ' the combo.
                             Work_Date = CDate(cbo日付.Text)
-                            If VB.Right(CommonDialog1Save.FileName, 4) = ".csv" Then
+                            If LCase(VB.Right(CommonDialog1Save.FileName, 4)) = ".csv" Then
                                 Write_Nippo_CSV(Work_Date)
-                            ElseIf VB.Right(CommonDialog1Save.FileName, 4) = ".txt" Then
+                            ElseIf LCase(VB.Right(CommonDialog1Save.FileName, 4)) = ".txt" Then
                                 Write_Nippo_TXT(Work_Date)
                             End If
                             FileClose(F_No)
@@ -288,9 +288,9 @@ Partial Friend Class frmFileOut
                                 work_j = DateDiff(DateInterval.Day, CDate(cbo範囲日付(0).Text), CDate(cbo範囲日付(1).Text))
                                 For iKojin = 0 To work_j
                                     Work_Date = System.Date.FromOADate(DateValue(cbo範囲日付(0).Text).ToOADate + iKojin)
-                                    If VB.Right(CommonDialog1Save.FileName, 4) = ".csv" Then
+                                    If LCase(VB.Right(CommonDialog1Save.FileName, 4)) = ".csv" Then
                                         Write_Nippo_CSV(Work_Date)
-                                    ElseIf VB.Right(CommonDialog1Save.FileName, 4) = ".txt" Then
+                                    ElseIf LCase(VB.Right(CommonDialog1Save.FileName, 4)) = ".txt" Then
                                         Write_Nippo_TXT(Work_Date)
                                     End If
                                 Next iKojin
@@ -321,9 +321,9 @@ Partial Friend Class frmFileOut
                                             ' The list text was built in the same "yyyy年 mm月 dd日"
                                             ' form at load, and DateValue reads it back as a date.
                                             Work_Date = DateValue(VB6.GetItemString(lst任意日付, j))
-                                            If VB.Right(CommonDialog1Save.FileName, 4) = ".csv" Then
+                                            If LCase(VB.Right(CommonDialog1Save.FileName, 4)) = ".csv" Then
                                                 Write_Nippo_CSV(Work_Date)
-                                            ElseIf VB.Right(CommonDialog1Save.FileName, 4) = ".txt" Then
+                                            ElseIf LCase(VB.Right(CommonDialog1Save.FileName, 4)) = ".txt" Then
                                                 Write_Nippo_TXT(Work_Date)
                                             End If
                                         End If
@@ -346,9 +346,9 @@ Partial Friend Class frmFileOut
                     ' file extension. When Prm1 is 2, the file is in 弥生 format. Any other Prm1
                     ' value lets Prm2 pick the payroll format.
                     If 出力ファイル.Prm1 = 0 Then    'Prm1=給与ソフト区分
-                        If VB.Right(CommonDialog1Save.FileName, 4) = ".csv" Then
+                        If LCase(VB.Right(CommonDialog1Save.FileName, 4)) = ".csv" Then
                             Write_Syuukei_CSV()
-                        ElseIf VB.Right(CommonDialog1Save.FileName, 4) = ".txt" Then
+                        ElseIf LCase(VB.Right(CommonDialog1Save.FileName, 4)) = ".txt" Then
                             Write_Syuukei_TXT()
                         End If
                     Else

@@ -246,9 +246,9 @@ L100:
 		mySQL = " update 起動 set 書き出しpath = " & " '" & Replace(起動.書き出しpath, "'", "''") & "' "
 		dbsmMst.Execute(mySQL)
 		'拡張子による指定があれば拡張子に応じた処理
-		If Strings.Right(CommonDialog1Save.FileName, 4) = ".csv" Then
+		If LCase(Strings.Right(CommonDialog1Save.FileName, 4)) = ".csv" Then
 			出力ファイル.Time = False
-		ElseIf Strings.Right(CommonDialog1Save.FileName, 4) = ".txt" Then 
+		ElseIf LCase(Strings.Right(CommonDialog1Save.FileName, 4)) = ".txt" Then 
 			出力ファイル.Time = True
 		End If
 		' Time is set only for .csv and .txt names. A .dat name leaves Time at its earlier value.
