@@ -197,12 +197,14 @@ Partial Friend Class frmKojinEdit
         FormIniFlag = False
         Exit Sub
 
-' Any error during building resets the card and restores the cursor. FormIniFlag is not cleared on
-' this path.
+' Any error during building resets the card, restores the cursor, reports the error and clears
+' FormIniFlag.
 bad_exit:
         打刻カード_Init()
         ' マウスポインタを元に戻す
         Me.Cursor = System.Windows.Forms.Cursors.Default
+        FormIniFlag = False
+        MsgBox(Err.Description, MsgBoxStyle.Critical)
     End Sub
 
     ''' <summary>
