@@ -30,9 +30,9 @@ Partial Friend Class frmKojinEdit
                 .Text = "  :  "
             Else
                 If (Len(.Text) = 5) Then     '正常ならばx(hhmm)
-                    ' Only the first two and last two characters are read; the middle one is not
-                    ' checked. Example: "08:30" gives 830, so hh = 8 and mm = 30.
-                    T = CShort(VB.Left(.Text, 2) & VB.Right(.Text, 2))
+                    ' The middle character must be a colon, and the first two and last two
+                    ' characters are read. Example: "08:30" gives 830, so hh = 8 and mm = 30.
+                    If VB.Mid(.Text, 3, 1) <> ":" Or Not Short.TryParse(VB.Left(.Text, 2) & VB.Right(.Text, 2), T) Then T = 10000
                 ElseIf InStr(1, .Text, ":") > 0 Then
                     ' Text with a colon at any other length gets 10000, which gives hh = 100. It
                     ' therefore always fails the 71-hour limit, and it is not reformatted.
@@ -40,7 +40,7 @@ Partial Friend Class frmKojinEdit
                 Else
                     ' Digits without a colon are read as hhmm. Example: "830" gives hh = 8 and mm
                     ' = 30, shown as "08:30".
-                    T = CShort(.Text)   '"hhmm" xで無い時
+                    If Not Short.TryParse(.Text, T) Then T = 10000   '"hhmm" xで無い時
                 End If
                 hh = CInt(T \ 100)
                 mm = CInt(T Mod 100)
@@ -50,7 +50,7 @@ Partial Friend Class frmKojinEdit
                     .Text = VB6.Format(hh, "00") & ":" & VB6.Format(mm, "00")
                 End If
                 ' Example: "72:00" or "09:60" is rejected here.
-                If hh > 71 Or mm > 59 Then '正常な時刻入力の場合は文字列を整形し、配列へ格納する
+                If T < 0 Or hh > 71 Or mm > 59 Then '正常な時刻入力の場合は文字列を整形し、配列へ格納する
                     MsgBox("時刻が正しくセットされていません。（00:00 ～ 71:59）" & vbCrLf _
                     & "打刻情報を修正してください。", MsgBoxStyle.Critical, "個人修正")
                     ' A rejected entry goes back to the stored value, and the stored value is not
@@ -99,18 +99,18 @@ Partial Friend Class frmKojinEdit
                 .Text = "  :  "
             Else
                 If (Len(.Text) = 5) Then     '正常ならばx(hhmm)
-                    T = CShort(VB.Left(.Text, 2) & VB.Right(.Text, 2))
+                    If VB.Mid(.Text, 3, 1) <> ":" Or Not Short.TryParse(VB.Left(.Text, 2) & VB.Right(.Text, 2), T) Then T = 10000
                 ElseIf InStr(1, .Text, ":") > 0 Then
                     T = 10000
                 Else
-                    T = CShort(.Text)   '"hhmm" xで無い時
+                    If Not Short.TryParse(.Text, T) Then T = 10000   '"hhmm" xで無い時
                 End If
                 hh = CInt(T \ 100)
                 mm = CInt(T Mod 100)
                 If T <> 10000 Then
                     .Text = VB6.Format(hh, "00") & ":" & VB6.Format(mm, "00")
                 End If
-                If hh > 71 Or mm > 59 Then '正常な時刻入力の場合は文字列を整形し、配列へ格納する
+                If T < 0 Or hh > 71 Or mm > 59 Then '正常な時刻入力の場合は文字列を整形し、配列へ格納する
                     MsgBox("時刻が正しくセットされていません。（00:00 ～ 71:59）" & vbCrLf _
                     & "打刻情報を修正してください。", MsgBoxStyle.Critical, "個人修正")
                     .Text = New String(打刻_Edit(Index).退1打刻データ)
@@ -156,18 +156,18 @@ Partial Friend Class frmKojinEdit
                 .Text = "  :  "
             Else
                 If (Len(.Text) = 5) Then     '正常ならばx(hhmm)
-                    T = CShort(VB.Left(.Text, 2) & VB.Right(.Text, 2))
+                    If VB.Mid(.Text, 3, 1) <> ":" Or Not Short.TryParse(VB.Left(.Text, 2) & VB.Right(.Text, 2), T) Then T = 10000
                 ElseIf InStr(1, .Text, ":") > 0 Then
                     T = 10000
                 Else
-                    T = CShort(.Text)   '"hhmm" xで無い時
+                    If Not Short.TryParse(.Text, T) Then T = 10000   '"hhmm" xで無い時
                 End If
                 hh = CInt(T \ 100)
                 mm = CInt(T Mod 100)
                 If T <> 10000 Then
                     .Text = VB6.Format(hh, "00") & ":" & VB6.Format(mm, "00")
                 End If
-                If hh > 71 Or mm > 59 Then '正常な時刻入力の場合は文字列を整形し、配列へ格納する
+                If T < 0 Or hh > 71 Or mm > 59 Then '正常な時刻入力の場合は文字列を整形し、配列へ格納する
                     MsgBox("時刻が正しくセットされていません。（00:00 ～ 71:59）" & vbCrLf _
                     & "打刻情報を修正してください。", MsgBoxStyle.Critical, "個人修正")
                     .Text = New String(打刻_Edit(Index).入2打刻データ)
@@ -213,18 +213,18 @@ Partial Friend Class frmKojinEdit
                 .Text = "  :  "
             Else
                 If (Len(.Text) = 5) Then     '正常ならばx(hhmm)
-                    T = CShort(VB.Left(.Text, 2) & VB.Right(.Text, 2))
+                    If VB.Mid(.Text, 3, 1) <> ":" Or Not Short.TryParse(VB.Left(.Text, 2) & VB.Right(.Text, 2), T) Then T = 10000
                 ElseIf InStr(1, .Text, ":") > 0 Then
                     T = 10000
                 Else
-                    T = CShort(.Text)   '"hhmm" xで無い時
+                    If Not Short.TryParse(.Text, T) Then T = 10000   '"hhmm" xで無い時
                 End If
                 hh = CInt(T \ 100)
                 mm = CInt(T Mod 100)
                 If T <> 10000 Then
                     .Text = VB6.Format(hh, "00") & ":" & VB6.Format(mm, "00")
                 End If
-                If hh > 71 Or mm > 59 Then '正常な時刻入力の場合は文字列を整形し、配列へ格納する
+                If T < 0 Or hh > 71 Or mm > 59 Then '正常な時刻入力の場合は文字列を整形し、配列へ格納する
                     MsgBox("時刻が正しくセットされていません。（00:00 ～ 71:59）" & vbCrLf _
                     & "打刻情報を修正してください。", MsgBoxStyle.Critical, "個人修正")
                     .Text = New String(打刻_Edit(Index).退2打刻データ)
