@@ -189,6 +189,10 @@ L0:
                         Err_Flag(IP_No) = 1
                         Me.Close()
                     End If
+                Else
+                    ComErrFlag = &H200S
+                    Err_Flag(IP_No) = 1
+                    Me.Close()
                 End If
             Case 11
                 If Mid$(RxDataMojiBuff, 1, 1) = Chr(2) Then         'STX
