@@ -186,6 +186,7 @@ ErrMsgEnd:
         ' Any error during loading ends here. The cursor is restored so the wait cursor does not
         ' remain.
         Me.Cursor = Cursors.Default
+        MsgBox(Err.Description, MsgBoxStyle.Critical)
         Exit Sub
     End Sub
 
