@@ -400,7 +400,7 @@ Partial Friend Class frmListEdit
 			Else
 				' A five-character entry is read as HH:MM, so "08:30" becomes 830.
 				If Len(.Text) = 5 Then
-                    val_Renamed = CShort(Mid(.Text, 1, 2) & Mid(.Text, 4, 2))
+                    If Mid(.Text, 3, 1) <> ":" Or Not Short.TryParse(Mid(.Text, 1, 2) & Mid(.Text, 4, 2), val_Renamed) Then val_Renamed = 10000
 				Else
 					' Any other length containing a colon is set to 10000, which gives HH 100 and
 					' is rejected below without reformatting the text.
@@ -408,7 +408,7 @@ Partial Friend Class frmListEdit
                         val_Renamed = 10000
 					Else
                         ' Digits alone are read as HHMM: "830" gives 08:30 and "5" gives 00:05.
-                        val_Renamed = CShort(.Text)
+                        If Not Short.TryParse(.Text, val_Renamed) Then val_Renamed = 10000
 					End If
 				End If
 				HH = val_Renamed \ 100
@@ -418,7 +418,7 @@ Partial Friend Class frmListEdit
                 End If
 				' Hours up to 71 are accepted, so times past midnight can be entered; "7230" gives
 				' HH 72 and is rejected.
-				If HH > 71 Or MM > 59 Then
+				If HH > 71 Or MM > 59 Or HH < 0 Or MM < 0 Then
                     MsgBox("時刻が正しくセットされていません。（00:00 ～ 71:59）" & vbCrLf & "打刻情報を修正してください。", MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical, "一覧修正")
                     ' On rejection the box goes back to the snapshot value, not to whatever it
                     ' held before this edit.

@@ -34,7 +34,7 @@ Partial Friend Class frmListEdit
 				If Len(.Text) = 5 Then
 					' Five characters are read as "HH:MM". For example, "12:34" becomes 1234, so
 					' wHH is 12 and wMM is 34.
-					wHHMM = CShort(Microsoft.VisualBasic.Mid(.Text, 1, 2) & Microsoft.VisualBasic.Mid(.Text, 4, 2))
+					If Microsoft.VisualBasic.Mid(.Text, 3, 1) <> ":" Or Not Short.TryParse(Microsoft.VisualBasic.Mid(.Text, 1, 2) & Microsoft.VisualBasic.Mid(.Text, 4, 2), wHHMM) Then wHHMM = 10000
 				Else
 					If InStr(1, .Text, ":") > 0 Then
 						' A colon in text that is not five characters long gets 10000, which makes
@@ -42,7 +42,7 @@ Partial Friend Class frmListEdit
 						wHHMM = 10000
 					Else
 						' Digits alone are read as HHMM. For example, "930" becomes 09:30.
-						wHHMM = CShort(.Text)
+						If Not Short.TryParse(.Text, wHHMM) Then wHHMM = 10000
 					End If
 				End If
 				
@@ -52,7 +52,7 @@ Partial Friend Class frmListEdit
 				If wHHMM <> 10000 Then .Text = Microsoft.VisualBasic.Compatibility.VB6.Format(wHH, "00") & ":" & Microsoft.VisualBasic.Compatibility.VB6.Format(wMM, "00")
 				
 				'時刻のチェックを行う
-				If wHH > 71 Or wMM > 59 Then
+				If wHH > 71 Or wMM > 59 Or wHH < 0 Or wMM < 0 Then
 					Call MsgBox("時刻が正しくセットされていません。（00:00 ～ 71:59）" & vbCrLf & "打刻情報を修正してください。", 16, "一覧修正")
 					' Puts back the last stored value, so a rejected entry never reaches 打刻_Edit.
 					.Text = New String(打刻_Edit(Index).退1打刻データ)
@@ -99,12 +99,12 @@ Partial Friend Class frmListEdit
 			Else
 				
 				If Len(.Text) = 5 Then
-					wHHMM = CShort(Microsoft.VisualBasic.Mid(.Text, 1, 2) & Microsoft.VisualBasic.Mid(.Text, 4, 2))
+					If Microsoft.VisualBasic.Mid(.Text, 3, 1) <> ":" Or Not Short.TryParse(Microsoft.VisualBasic.Mid(.Text, 1, 2) & Microsoft.VisualBasic.Mid(.Text, 4, 2), wHHMM) Then wHHMM = 10000
 				Else
 					If InStr(1, .Text, ":") > 0 Then
 						wHHMM = 10000
 					Else
-						wHHMM = CShort(.Text)
+						If Not Short.TryParse(.Text, wHHMM) Then wHHMM = 10000
 					End If
 				End If
 				
@@ -114,7 +114,7 @@ Partial Friend Class frmListEdit
 				If wHHMM <> 10000 Then .Text = Microsoft.VisualBasic.Compatibility.VB6.Format(wHH, "00") & ":" & Microsoft.VisualBasic.Compatibility.VB6.Format(wMM, "00")
 				
 				'時刻のチェックを行う
-				If wHH > 71 Or wMM > 59 Then
+				If wHH > 71 Or wMM > 59 Or wHH < 0 Or wMM < 0 Then
 					Call MsgBox("時刻が正しくセットされていません。（00:00 ～ 71:59）" & vbCrLf & "打刻情報を修正してください。", 16, "一覧修正")
 					.Text = New String(打刻_Edit(Index).入2打刻データ)
 					txt入2_Adjust = Index + 1
@@ -156,12 +156,12 @@ Partial Friend Class frmListEdit
 			Else
 				
 				If Len(.Text) = 5 Then
-					wHHMM = CShort(Microsoft.VisualBasic.Mid(.Text, 1, 2) & Microsoft.VisualBasic.Mid(.Text, 4, 2))
+					If Microsoft.VisualBasic.Mid(.Text, 3, 1) <> ":" Or Not Short.TryParse(Microsoft.VisualBasic.Mid(.Text, 1, 2) & Microsoft.VisualBasic.Mid(.Text, 4, 2), wHHMM) Then wHHMM = 10000
 				Else
 					If InStr(1, .Text, ":") > 0 Then
 						wHHMM = 10000
 					Else
-						wHHMM = CShort(.Text)
+						If Not Short.TryParse(.Text, wHHMM) Then wHHMM = 10000
 					End If
 				End If
 				
@@ -171,7 +171,7 @@ Partial Friend Class frmListEdit
 				If wHHMM <> 10000 Then .Text = Microsoft.VisualBasic.Compatibility.VB6.Format(wHH, "00") & ":" & Microsoft.VisualBasic.Compatibility.VB6.Format(wMM, "00")
 				
 				'時刻のチェックを行う
-				If wHH > 71 Or wMM > 59 Then
+				If wHH > 71 Or wMM > 59 Or wHH < 0 Or wMM < 0 Then
 					Call MsgBox("時刻が正しくセットされていません。（00:00 ～ 71:59）" & vbCrLf & "打刻情報を修正してください。", 16, "一覧修正")
 					.Text = New String(打刻_Edit(Index).退2打刻データ)
 					txt退2_Adjust = Index + 1
