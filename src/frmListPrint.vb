@@ -86,7 +86,7 @@ Friend Class frmListPrint
 
         Dim adr As Short
 
-        ' Any failure ends Load silently, and FormIniFlag stays True.
+        ' Any failure ends Load with a message, and FormIniFlag stays True.
         On Error GoTo LOAD_ERR
         'MDIフォームの上部及び左部に合わせる
         Me.Top = 0
@@ -140,6 +140,8 @@ Friend Class frmListPrint
         FormIniFlag = False
         Exit Sub
 LOAD_ERR:
+        MsgBox("初期化エラーが発生しました。" & vbCrLf &
+               "Error=" & Err.Number & vbCrLf & Err.Description, MsgBoxStyle.Exclamation, "印刷")
     End Sub
 
     Private Sub frmListPrint_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
