@@ -111,6 +111,7 @@ Friend Class frmMonthChg
         If Err.Number Then
             Err.Clear()
             dbsmMst.Close()
+            dbsmMon.Close()
             'データファイル破損時に
             FileCopy(My.Application.Info.DirectoryPath & "\data\excite.mdb", mySyori)
             dbsmMon = DAODBEngine_definst.OpenDatabase(mySyori)
@@ -155,7 +156,7 @@ Friend Class frmMonthChg
 		
 		Exit Sub
 L0:
-
+        MsgBox(Err.Description, MsgBoxStyle.Critical, "処理月")
     End Sub
 
     Private Sub cmdCancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCancel.Click
