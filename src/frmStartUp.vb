@@ -195,6 +195,13 @@ DB_ERROR:
 		Err.Clear()
 		On Error Resume Next
 
+		' Handles left open by an earlier attempt are closed before the files are opened again.
+		If Not dbsmMon Is Nothing Then dbsmMon.Close()
+		If Not dbsmTmp Is Nothing Then dbsmTmp.Close()
+		If Not dbsmCal Is Nothing Then dbsmCal.Close()
+		If Not dbsmDev Is Nothing Then dbsmDev.Close()
+		Err.Clear()
+
 		Syori_NenTuki_moto = szYear & szMonth
 		DB_FileName = My.Application.Info.DirectoryPath & "\data\" & Syori_NenTuki_moto & "excite.mdb"
 
@@ -214,11 +221,10 @@ DB_ERROR:
 			dbsmMon = DAODBEngine_definst.OpenDatabase(DB_FileName)
 			dbsmMst = DAODBEngine_definst.OpenDatabase(My.Application.Info.DirectoryPath & "\data\excite.mdb")
 		End If
-		' These opens still run under Resume Next, so a failure here is not reported.
+		On Error GoTo DB_Err
+		' A failure in these opens is reported.
 		dbsmTmp = DAODBEngine_definst.OpenDatabase(My.Application.Info.DirectoryPath & "\data\excite_tmp.mdb")
 		dbsmCal = DAODBEngine_definst.OpenDatabase(My.Application.Info.DirectoryPath & "\data\カレンダー.mdb")
-
-		On Error GoTo DB_Err
 
 		' A zero result leaves the form open and the month unopened.
 		rtn = 締日_日替時刻_Read()
