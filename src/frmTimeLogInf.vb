@@ -366,6 +366,7 @@ Friend Class frmTimeLogInf
 
 L0:
            Me.Cursor = System.Windows.Forms.Cursors.Default
+           MsgBox(Err.Description, MsgBoxStyle.Critical)
 
        End Sub
 	Private Function 日報表示_Init() As Short
