@@ -112,8 +112,13 @@ ComOpenErr:
         Do
             RxDataTmp = RxRespRecv()
 
+            If RxDataTmp = "" Then
+                ComErrFlag = ComErr_RXNONE
+                Exit Sub
+            End If
+
             ' A reply whose first 4 characters are not the command code is ignored and the next
-            ' packet is read. The loop ends only on a matching reply.
+            ' packet is read. The loop ends only on a matching reply or an empty read.
             If Mid(RxDataTmp, 1, 4) = CalcoloCmd_GetUnTxData(KisyuInfo.protocol) Then
                 ' Character 11 is the status. A status other than Ready returns before the Delete
                 ' command is sent, so the clock keeps its records.
