@@ -70,6 +70,16 @@ Public Class EditTests
         Assert.IsTrue(f.txt入1(16).TabStop And Not f.txt入1(0).TabStop)
         f.cmdBefore.PerformClick()
         Assert.AreEqual(0, f.picSheet.Top)
+
+        ' With closing day 28, March 2026 follows a 28-day February: its period is 03/01-03/28, day N in slot N.
+        TestEnv.FreshData()
+        TestEnv.Query("excite.mdb", "update 会社 set 締日 = '28'; update 起動 set 起動年 = '2026', 起動月 = '03'")
+        TestEnv.OpenMonth("2026", "03")
+        TestEnv.Query("202603excite.mdb", "insert into 個人 values ('01','1','山田','Calcolo100','01','000000001','01','1','" & Yamada & "')")
+        MyProject.Forms.MDIForm1.mnuKojinEdit_Click(Nothing, EventArgs.Empty)
+        f = MyProject.Forms.frmKojinEdit
+        Assert.AreEqual(" 2026年03月01日| 2026年03月28日", f.lbl日付(1).Text & "|" & f.lbl日付(28).Text)
+        Assert.IsFalse(f.txt入1(29).Enabled)
     End Sub
 
     <Test>
@@ -79,6 +89,14 @@ Public Class EditTests
         ' A time past 71:59 or minutes past 59 is refused and the old value restored.
         f.txt入1(13).Focus()
         f.txt入1(13).Text = "0860"
+        Using boxes As New MessageBoxes(DialogResult.OK)
+            f.txt退1(13).Focus()
+            StringAssert.StartsWith("時刻が正しくセットされていません。（00:00 ～ 71:59）", boxes.Texts.Single())
+        End Using
+        Assert.AreEqual("08:25", f.txt入1(13).Text)
+        ' So is pasted text that is no time.
+        f.txt入1(13).Focus()
+        f.txt入1(13).Text = "ab:cd"
         Using boxes As New MessageBoxes(DialogResult.OK)
             f.txt退1(13).Focus()
             StringAssert.StartsWith("時刻が正しくセットされていません。（00:00 ～ 71:59）", boxes.Texts.Single())
@@ -191,6 +209,13 @@ Public Class EditTests
         f.cboDate.SelectedIndex = 12
         f.txt退1(0).Focus()
         f.txt退1(0).Text = "0860"
+        Using boxes As New MessageBoxes(DialogResult.OK)
+            f.txt入2(0).Focus()
+            StringAssert.StartsWith("時刻が正しくセットされていません。（00:00 ～ 71:59）", boxes.Texts.Single())
+        End Using
+        Assert.AreEqual("17:40", f.txt退1(0).Text)
+        f.txt退1(0).Focus()
+        f.txt退1(0).Text = "-830"
         Using boxes As New MessageBoxes(DialogResult.OK)
             f.txt入2(0).Focus()
             StringAssert.StartsWith("時刻が正しくセットされていません。（00:00 ～ 71:59）", boxes.Texts.Single())
