@@ -731,7 +731,7 @@ Err_Renamed:
         '-------------------------------------------------------------------------------
 
         Dim cnt As Short
-        Dim XXX_Mark As String
+        Dim ID_Mark As String
 
         On Error GoTo Err_Renamed
 
@@ -768,9 +768,9 @@ Err_Renamed:
                     ' The ID is the mark, then the two-digit terminal, then the card number.
                     ' Terminal "01" with card "123456789" gives "F01123456789", which is 1 + 2 + 9
                     ' = 12 characters and matches ＩＤ番号_Digit.
-                    If (個人(cnt).機器 = "Calcolo100") Then XXX_Mark = "F"
+                    If (個人(cnt).機器 = "Calcolo100") Then ID_Mark = "F"
 
-                    個人(cnt).ＩＤ = XXX_Mark & 個人(cnt).端末番号 & 個人(cnt).カード番号 'CARD TYPE
+                    個人(cnt).ＩＤ = ID_Mark & 個人(cnt).端末番号 & 個人(cnt).カード番号 'CARD TYPE
 
                 End If
 
