@@ -47,7 +47,7 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing.Compatibility.VB6
                 Return mScaleMode
             End Get
             Set(value As Short)
-                If value <> 1 AndAlso value <> 6 Then Throw New NotImplementedException("ScaleMode " & value & " (issue 7)")
+                If value <> 1 AndAlso value <> 6 Then Throw New NotImplementedException("ScaleMode " & value)
                 mScaleMode = value
                 ScaleLeft = 0
                 ScaleTop = 0
