@@ -405,7 +405,7 @@ L0:
             Else
                 GridMasSet.Item(対象_GridCol, i).Value = False
             End If
-            個人(i).削除マーク = 0
+            個人_Edit(i).削除マーク = 0
 
         Next i
 

@@ -58,6 +58,11 @@ Public Class MastersTests
         Staff("03", "000005", "000000005", "0")
         Dim f As frmMasSet = OpenStaff()
         Dim g As DataGridView = f.GridMasSet
+        ' A mark left when 登録 reloads the grid deletes nothing afterwards.
+        g.CurrentCell = g(1, 0)
+        Key(g, Keys.Space)
+        f.cmdSet.PerformClick()
+        Assert.IsFalse(f.cmdDelete.Enabled)
         g.CurrentCell = g(1, 1)
         Key(g, Keys.Space)
         Assert.IsTrue(f.cmdDelete.Enabled, "a marked row enables 削除")
