@@ -289,17 +289,19 @@ TryAgein:
                     '2020/10/29 add
                     'ファイル異常データ（存在しない日付）のチェックと処理
                     If Integer.Parse(タイムカード(wm).日) <= GetDaysOfMonth(cal100_year, Integer.Parse(タイムカード(wm).月)) Then 'カレンダー範囲内の日付データ
-                        ' A punch before the day-change hour stays on the date in the file, and
-                        ' its hour is raised by 24. With a day-change hour of 05, 02:30 becomes
-                        ' 26:30. Codes 07 and 17 add 24 on their own test, so the two increases
-                        ' stack.
+                        ' A punch before the day-change hour moves back to the day before, and
+                        ' its hour is raised by 24. With a day-change hour of 05, 02:30 on the 4th
+                        ' becomes 26:30 on the 3rd. Codes 07 and 17 move back one more day on
+                        ' their own test, so the two changes stack.
                         If ((タイムカード(wm).時) < kaisya_time Or タイムカード(wm).異例コード = "07" Or タイムカード(wm).異例コード = "17") Then        '日替時刻前の時刻の場合, or 仮休開始 or 仮休終了
                             cal100_time = CShort(Integer.Parse(タイムカード(wm).時))
                             StTimeKinmuOpen = CDate(VB6.Format(cal100_year, "0000") & "/" & タイムカード(wm).月 & "/" & タイムカード(wm).日)
                             If (タイムカード(wm).時) < kaisya_time Then
+                                StTimeKinmuOpen = DateAdd(DateInterval.Day, -1, StTimeKinmuOpen)
                                 cal100_time = cal100_time + 24
                             End If
                             If タイムカード(wm).異例コード = "07" Or タイムカード(wm).異例コード = "17" Then
+                                StTimeKinmuOpen = DateAdd(DateInterval.Day, -1, StTimeKinmuOpen)
                                 cal100_time = cal100_time + 24
                             End If
                             タイムカード(wm).月 = VB6.Format(StTimeKinmuOpen, "mm")

@@ -73,13 +73,14 @@ Public Class DataInputTests
         Assert.IsTrue(input.cmd収集一覧.Enabled AndAlso input.cmd重複削除.Enabled)
 
         ' Collected again with one more record, only the new punch is added: the others are already there.
-        ' A punch before the day-change time (03:00) stays on its day with 24 added to the hour.
-        file = PunchFile("dakoku-2611b.csv", Rec("0001", "11", "02", "083001", "173002"), Rec("0002", "11", "03", "090001"), Rec("0001", "11", "02", "083003"), Rec("0002", "11", "04", "023001"))
+        ' A punch before the day-change time (03:00) moves to the day before with 24 added to the hour,
+        ' and so does one with code 07.
+        file = PunchFile("dakoku-2611b.csv", Rec("0001", "11", "02", "083001", "173002"), Rec("0002", "11", "03", "090001"), Rec("0001", "11", "02", "083003"), Rec("0002", "11", "04", "023001"), Rec("0001", "11", "05", "100007"))
         Using dialogs As New CollectDialogs(file), boxes As New MessageBoxes(DialogResult.OK)
             input.cmdデータ収集.PerformClick()
         End Using
-        Assert.AreEqual("4,1,0,0,0,0", Counts(input))
-        Assert.AreEqual("11|04|26|30|未", TestEnv.Query("excite_tmp.mdb", "select 月, 日, 時, 分, 移行マーク from タイムカードテンプ where rowid = 5"))
+        Assert.AreEqual("5,1,0,0,0,0", Counts(input))
+        Assert.AreEqual("11|03|26|30|未,11|04|34|00|未", TestEnv.Query("excite_tmp.mdb", "select group_concat(月||'|'||日||'|'||時||'|'||分||'|'||移行マーク) from タイムカードテンプ where rowid > 4"))
     End Sub
 
     <Test>
