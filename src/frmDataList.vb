@@ -93,13 +93,14 @@ Partial Friend Class frmDataList
             DB_FILE.タイムカード(intCount).分 = CStr(recTmp.Fields(3).Value)
             DB_FILE.タイムカード(intCount).IDコード = CStr(recTmp.Fields(5).Value)
             DB_FILE.タイムカード(intCount).入退 = CStr(recTmp.Fields(6).Value)
-            DB_FILE.タイムカード(intCount).端末番号 = CStr(recTmp.Fields(12).Value)
+            DB_FILE.タイムカード(intCount).端末番号 = CStr(recTmp.Fields(12).Value & "")
             ' Single quotes are doubled so the terminal number stays inside the SQL string
             ' literal.
             DB_FILE.recDev = dbsmDev.OpenRecordset("SELECT * FROM 端末 where (端末番号 = '" & Replace(New String(DB_FILE.タイムカード(intCount).端末番号), "'", "''") & "') ")
             bDev_Flg = True
-            ' The terminal name is the second column of the first matching 端末 row.
-            DB_FILE.タイムカード(intCount).端末名称 = CStr(DB_FILE.recDev.Fields(1).Value)
+            ' The terminal name is the second column of the first matching 端末 row, and stays blank
+            ' when no row matches.
+            If DB_FILE.recDev.RecordCount <> 0 Then DB_FILE.タイムカード(intCount).端末名称 = CStr(DB_FILE.recDev.Fields(1).Value)
             DB_FILE.recDev.Close()
             bDev_Flg = False
             recTmp.MoveNext() ''レコードを順に移動

@@ -166,6 +166,8 @@ Public Class DataInputTests
     <Test>
     Public Sub Lists_show_their_rows_fourteen_a_page()
         TempRows()
+        ' A row as USB collection writes it, with no 端末コード.
+        TestEnv.Query("excite_tmp.mdb", "update タイムカードテンプ set 端末コード = null where IDコード = 'F01000000006'")
         Dim input As frmDataInput = OpenDataInput()
         Assert.AreEqual("15,1,3,2,1,1", Counts(input))
         Dim shown As New List(Of String)
@@ -194,7 +196,7 @@ Public Class DataInputTests
         Assert.AreEqual("未処理データ一覧: 1=11/02 09:00/000000003/退/01/端末01 2=11/02 09:00/000000004/退/01/端末01 3=11/02 09:00/000000005/退/01/端末01", shown(4))
         Assert.AreEqual("マスタなしデータ一覧: 1=11/02 09:00/000000003/退/01/端末01 2=11/02 09:00/000000005/退/01/端末01", shown(5))
         Assert.AreEqual("月度違いデータ一覧: 1=11/02 09:00/000000004/退/01/端末01", shown(6))
-        Assert.AreEqual("正常データ一覧: 1=11/02 09:00/000000006/退/01/端末01", shown(7))
+        Assert.AreEqual("正常データ一覧: 1=11/02 09:00/000000006/退//", shown(7))
     End Sub
 
     <Test>
