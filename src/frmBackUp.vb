@@ -162,7 +162,7 @@ L0:
 							MsgBox("書き込み禁止になっています。　ＯＫ", MsgBoxStyle.Exclamation, "確認")
 							Exit Sub
 						End If
-						On Error Resume Next
+						On Error GoTo L0
 					Else
 						Exit Sub
 					End If

@@ -131,7 +131,7 @@ Public Class BackupTests
         TestEnv.OpenMonth("2026", "11")
         Dim copy As String = Path.Combine(folder, "202611excite100bk.mdb")
         File.WriteAllText(copy, "old")
-        Using boxes As New MessageBoxes(DialogResult.No, DialogResult.Yes, DialogResult.OK, DialogResult.Yes, DialogResult.OK)
+        Using boxes As New MessageBoxes(DialogResult.No, DialogResult.Yes, DialogResult.OK, DialogResult.Yes, DialogResult.OK, DialogResult.Yes, DialogResult.OK)
             Backup(Sub(f)
                        f.opt当月.Checked = True
                        f.cmdOk.PerformClick()
@@ -140,11 +140,15 @@ Public Class BackupTests
                        f.cmdOk.PerformClick()
                        Assert.AreEqual("old", File.ReadAllText(copy), "a read-only file is refused")
                        File.SetAttributes(copy, FileAttributes.Normal)
+                       Using inUse As FileStream = File.Open(copy, FileMode.Open, FileAccess.Read, FileShare.None)
+                           f.cmdOk.PerformClick()
+                       End Using
                        f.cmdOk.PerformClick()
                    End Sub)
             StringAssert.StartsWith(folder & "\202611excite100bk.mdbはすでに存在しています。", boxes.Texts(0))
             Assert.AreEqual("書き込み禁止になっています。　ＯＫ", boxes.Texts(2))
-            Assert.AreEqual(5, boxes.Texts.Count)
+            StringAssert.StartsWith("バックアップに失敗しました。", boxes.Texts(4))
+            Assert.AreEqual(7, boxes.Texts.Count)
         End Using
         Assert.AreEqual(File.ReadAllBytes(Path.Combine(TestEnv.DataDir, "202611excite.mdb")), File.ReadAllBytes(copy))
 
