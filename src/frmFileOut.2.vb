@@ -103,8 +103,7 @@ Partial Friend Class frmFileOut
         Dim flag As Boolean
         Dim Work_Date As Date
 
-        ' Any error jumps to L1. There the cursor is reset and F_No is closed without any message,
-        ' so a failed export ends silently.
+        ' Any error jumps to L1. There the cursor is reset, F_No is closed and the error is shown.
         On Error GoTo L1
 
         '対象者がない場合は出力しない
@@ -378,6 +377,7 @@ Partial Friend Class frmFileOut
 L1:
         Me.Cursor = System.Windows.Forms.Cursors.Default
         FileClose(F_No)
+        MsgBox("ファイルを書き込めませんでした。" & vbCrLf & "Error=" & Err.Number & vbCrLf & Err.Description, MsgBoxStyle.OKOnly Or MsgBoxStyle.Exclamation, "ファイル出力エラー")
 
     End Sub
 	
